@@ -467,7 +467,7 @@ Public Class FlujoDeCargas
     ''' </summary>
     Private Function maxErrorNRD(ByVal dP As IVector(Of Double), ByVal dQ As IVector(Of Double))
         Dim i As Integer
-        Dim maxdQ = 0
+        Dim maxdQ As Double = 0
         For i = 0 To nnudos - 2 - nPV - ndesconectados
             'el ultimo nudo está conectado con el slack por lo tanto siempre es mayor
             If Math.Abs(dQ(i)) > maxdQ Then
@@ -565,7 +565,7 @@ Public Class FlujoDeCargas
     Private Sub IterarNR(ByRef x As IVector(Of Double))
         Dim matJacobiana As MatrizCompacta(Of Double) = Jacobiana()
         If useMatLab = True Then
-            x = matlab.ResolverSistemaMlab(matJacobiana.toArray, x.toArray())
+            x = New VectorCompacto(Of Double)(matlab.ResolverSistemaMlab(matJacobiana.toArray, x.toArray()))
         Else
             Dim resolutor As New Sistema(matJacobiana, x)
             x = resolutor.ResolverGauss()
