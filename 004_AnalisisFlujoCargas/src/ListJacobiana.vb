@@ -49,7 +49,7 @@ Public Class ListJacobiana
 
       nudo = red.nudo(i)
       ' The reference node has no P or Q equation, so it gets no label and does not advance k.
-      If nudo.tipoNudo <> SistemasElectricos.TIPONUDO.NUDOREFERENCIA Then
+      If nudo.tipoNudo <> SistemasElectricos.TIPONUDO.OSCILANTE Then
         DataGridView1.Columns(k + 1).HeaderText = nudo.id & " (ang.)"
         DataGridView1.Rows(k).Cells(0).Value = nudo.id & " (P)"
         DataGridView1.Columns(i + k1 - 1).HeaderText = nudo.id & " (volt)"

@@ -316,9 +316,9 @@ Public Class RedElectrica
                 .TENSIONMODULO = miNudo.U.modulo
                 ' Back from radians to degrees for storage.
                 .TENSIONARGUMENTO = miNudo.U.argumento * 180 / Math.PI
-                ' CONEXION is derived from the solved type, so a bus the solver marks Inactivo is
+                ' CONEXION is derived from the solved type, so a bus the solver marks DESCONECTADO is
                 ' saved as disconnected.
-                .CONEXION = (miNudo.tipoNudo <> TIPONUDO.Inactivo)
+                .CONEXION = (miNudo.tipoNudo <> TIPONUDO.DESCONECTADO)
             End With
         Next
 
@@ -562,7 +562,7 @@ Public Class RedElectrica
                 valorTipoNudo = objHoja.Cells(c, 4).value
                 ' A type text other than OSC, PV or PQ leaves the Nudo's default type.
                 If valorTipoNudo = "OSC" Then
-                    miNudo.tipoNudo = TIPONUDO.slack
+                    miNudo.tipoNudo = TIPONUDO.OSCILANTE
                 ElseIf valorTipoNudo = "PV" Then
                     miNudo.tipoNudo = TIPONUDO.PV
                 ElseIf valorTipoNudo = "PQ" Then
@@ -717,7 +717,7 @@ Public Class RedElectrica
 
                 addNudo(miNudo.id, miNudo.tipoNudo, miNudo.U.modulo, miNudo.U.argumento, miNudo.Un)
 
-                If miNudo.tipoNudo = TIPONUDO.PV Or miNudo.tipoNudo = TIPONUDO.slack Then
+                If miNudo.tipoNudo = TIPONUDO.PV Or miNudo.tipoNudo = TIPONUDO.OSCILANTE Then
                     If miNudo.tipoNudo = TIPONUDO.PV Then
                         addGenerador("G" & i, miNudo.id, True, miNudo.Uprog, miNudo.Pg, miNudo.Qg, 9999, -9999, miNudo.Qmax, miNudo.Qmin)
                     Else 'Osc
