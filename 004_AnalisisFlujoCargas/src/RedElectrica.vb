@@ -673,7 +673,7 @@ Public Class RedElectrica
             'Revisando los parámetros
             renglon = renglon.Replace(".", ",")
             ' The base MVA is read from six characters starting at offset 31 of the title line.
-            renglon = renglon.Substring(31, 6)
+            renglon = Mid(renglon, 32, 6)
             setParametros(0.0001, 50, renglon, False, 0, Date.Today)
 
             renglon = miArchivo.ReadLine.Substring(0, 3)
@@ -708,7 +708,7 @@ Public Class RedElectrica
                 miNudo.Qg = renglon.Substring(67, 8)
                 miNudo.Qmax = renglon.Substring(90, 8)
                 miNudo.Qmin = renglon.Substring(98, 8)
-                miNudo.Pd = renglon.Substring(40, 8)
+                miNudo.Pd = renglon.Substring(40, 9)
                 miNudo.Qd = renglon.Substring(49, 9)
                 ' The field at offset 106 is passed as the shunt's G and the one at 114 as its B.
                 ' A shunt row is created only when either one is nonzero.
@@ -1006,9 +1006,9 @@ Public Class RedElectrica
 
             For Each midatarow In midataset.Tables(0).Rows
                 hashNudos.Add(midatarow.Item("idnudo"), numero)
-                cadena = cadena & numero.ToString.PadLeft(4) & "  " & _
+                cadena = cadena & numero.ToString.PadLeft(4) & " " & _
                     midatarow("IDNUDO").ToString.PadRight(12) & _
-                midatarow("AREA").ToString.PadLeft(2) & _
+                midatarow("AREA").ToString.PadLeft(3) & _
                     midatarow("ZONA").ToString.PadLeft(3) & " " & _
                     midatarow("TIPONUDO").ToString.PadLeft(2) & " " & _
                 Math.Round(CDbl(midatarow("TENSIONPU")), 4).ToString("0.0000") & _
