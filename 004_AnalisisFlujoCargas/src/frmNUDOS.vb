@@ -20,8 +20,8 @@ Public Class frmNUDOS
 
     Private Sub actualizarTension()
         ' Kilovolts are the per-unit magnitude times the nominal voltage; for example, 1.05 × 132
-        ' gives 138.6. Both texts are converted implicitly, so an empty box throws.
-        tensionKVTextBox1.Text = Me.TENSIONMODULOTextBox.Text * Me.TENSIONNOMINALTextBox.Text
+        ' gives 138.6. An empty box, as on a new bus, counts as 0.
+        tensionKVTextBox1.Text = Nz(Me.TENSIONMODULOTextBox.Text) * Nz(Me.TENSIONNOMINALTextBox.Text)
     End Sub
     Private Sub TENSIONMODULOTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TENSIONMODULOTextBox.TextChanged
         actualizarTension()
