@@ -10,9 +10,9 @@ Public Class ListCargas
         Me.requery()
         With Me.DataGridView1
             columnas = .Columns
-            ' Column lookup by name ignores case, so these names match the query aliases.
-            columnas("idcarga").HeaderText = "Nombre"
-            columnas("idnudo").HeaderText = "Nudo"
+            ' Mono looks columns up by their exact name, so these are written as the query names them.
+            columnas("IDCARGA").HeaderText = "Nombre"
+            columnas("IDNUDO").HeaderText = "Nudo"
             columnas("Pd").HeaderText = " P (MW)"
             columnas("Qd").HeaderText = " Q (MVAr)"
             .DefaultCellStyle.Format = formatoDecimal

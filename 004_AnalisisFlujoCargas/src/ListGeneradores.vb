@@ -10,16 +10,16 @@ Public Class ListGeneradores
         Me.requery()
         With Me.DataGridView1
             columnas = .Columns
-            columnas("idgenerador").HeaderText = "Nombre"
-            columnas("Vp").HeaderText = "Vprog(p.u)"
+            columnas("IDGENERADOR").HeaderText = "Nombre"
+            columnas("vp").HeaderText = "Vprog(p.u)"
             columnas("V").HeaderText = "V(p.u)"
-            columnas("idnudo").HeaderText = "Nudo"
+            columnas("IDNUDO").HeaderText = "Nudo"
             columnas("P").HeaderText = "P (MW)"
             columnas("Q").HeaderText = "Q (MVAr)"
-            columnas("Pmax").HeaderText = "Pmax (MW)"
-            columnas("Qmax").HeaderText = "Qmax (MVAr)"
-            columnas("Pmin").HeaderText = "Pmin (MW)"
-            columnas("Qmin").HeaderText = "Qmin (MVAr)"
+            columnas("PMAX").HeaderText = "Pmax (MW)"
+            columnas("QMAX").HeaderText = "Qmax (MVAr)"
+            columnas("PMIN").HeaderText = "Pmin (MW)"
+            columnas("QMIN").HeaderText = "Qmin (MVAr)"
             .DefaultCellStyle.Format = formatoDecimal
             .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         End With

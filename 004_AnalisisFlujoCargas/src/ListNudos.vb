@@ -7,7 +7,7 @@ Public Class ListNudos
     ' Multiplying by -CONEXION keeps a value when CONEXION is -1 and zeroes it when it is 0, per
     ' node and per generator or load. VKV is nominal kV times per-unit modulus, e.g. 132 x 1.02 =
     ' 134.64 kV. QMAX and QMIN are summed without that filter for the limit check.
-    Me.DataSource = "SELECT NUDOS.IDNUDO ,NUDOS.TIPONUDO AS TIPONUDO, NUDOS.TENSIONNOMINAL AS TENSIONNOMINAL, NUDOS.TENSIONNOMINAL*NUDOS.TENSIONMODULO*-CONEXION AS VKV, NUDOS.TENSIONMODULO*-CONEXION AS TENSION, NUDOS.TENSIONARGUMENTO*-CONEXION AS ANGULO, SUM(GENERADORES.PG*-GENERADORES.CONEXION)*-CONEXION AS PG, SUM(GENERADORES.QG*-GENERADORES.CONEXION)*-CONEXION AS QG, SUM(CARGAS.PCARGA*-CARGAS.CONEXION)*-CONEXION AS PD, SUM(CARGAS.QCARGA*-CARGAS.CONEXION)*-CONEXION AS QD, SUM(SHUNTS.PS*-SHUNTS.conexion) AS PS, SUM(SHUNTS.QS*-SHUNTS.conexion) AS QS, SUM(GENERADORES.QMAX) AS QMAX, SUM(GENERADORES.QMIN) AS QMIN, NUDOS.CONEXION AS CONEXION FROM ((NUDOS LEFT JOIN GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) LEFT JOIN CARGAS ON NUDOS.IDNUDO = CARGAS.IDNUDO) LEFT JOIN SHUNTS ON NUDOS.IDNUDO = SHUNTS.IDNUDO GROUP BY NUMERO,NUDOS.IDNUDO,TIPONUDO,TENSIONMODULO,TENSIONARGUMENTO,TENSIONNOMINAL,NUDOS.CONEXION "
+    Me.DataSource = "SELECT NUDOS.IDNUDO ,NUDOS.TIPONUDO AS TIPONUDO, NUDOS.TENSIONNOMINAL AS TENSIONNOMINAL, NUDOS.TENSIONNOMINAL*NUDOS.TENSIONMODULO*-NUDOS.CONEXION AS VKV, NUDOS.TENSIONMODULO*-NUDOS.CONEXION AS TENSION, NUDOS.TENSIONARGUMENTO*-NUDOS.CONEXION AS ANGULO, SUM(GENERADORES.PG*-GENERADORES.CONEXION)*-NUDOS.CONEXION AS PG, SUM(GENERADORES.QG*-GENERADORES.CONEXION)*-NUDOS.CONEXION AS QG, SUM(CARGAS.PCARGA*-CARGAS.CONEXION)*-NUDOS.CONEXION AS PD, SUM(CARGAS.QCARGA*-CARGAS.CONEXION)*-NUDOS.CONEXION AS QD, SUM(SHUNTS.PS*-SHUNTS.conexion) AS PS, SUM(SHUNTS.QS*-SHUNTS.conexion) AS QS, SUM(GENERADORES.QMAX) AS QMAX, SUM(GENERADORES.QMIN) AS QMIN, NUDOS.CONEXION AS CONEXION FROM ((NUDOS LEFT JOIN GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) LEFT JOIN CARGAS ON NUDOS.IDNUDO = CARGAS.IDNUDO) LEFT JOIN SHUNTS ON NUDOS.IDNUDO = SHUNTS.IDNUDO GROUP BY NUMERO,NUDOS.IDNUDO,TIPONUDO,TENSIONMODULO,TENSIONARGUMENTO,TENSIONNOMINAL,NUDOS.CONEXION "
     requery()
     ' Columns are looked up by the query aliases, so they exist only after requery(). Renaming an
     ' alias means changing the lookups here.
@@ -15,17 +15,17 @@ Public Class ListNudos
       .DefaultCellStyle.Format = formatoDecimal
       .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
       .Columns("TIPONUDO").HeaderText = "Tipo de Nudo"
-      .Columns("idnudo").HeaderText = "NOMBRE"
+      .Columns("IDNUDO").HeaderText = "NOMBRE"
       .Columns("TENSIONNOMINAL").HeaderText = "V nom.(kV)"
       .Columns("VKV").HeaderText = "V (kV)"
       .Columns("TENSION").HeaderText = "V (P.U)"
-      .Columns("angulo").HeaderText = "Ángulo (º)"
+      .Columns("ANGULO").HeaderText = "Ángulo (º)"
       .Columns("PG").HeaderText = "Pg (MW)"
       .Columns("QG").HeaderText = "Qg (MVAr)"
-      .Columns("Pd").HeaderText = "Pcarga (MW)"
-      .Columns("qd").HeaderText = "Qcarga (MVAr)"
-      .Columns("ps").HeaderText = "Pshunt (MW)"
-      .Columns("qs").HeaderText = "Qshunt (MVAr)"
+      .Columns("PD").HeaderText = "Pcarga (MW)"
+      .Columns("QD").HeaderText = "Qcarga (MVAr)"
+      .Columns("PS").HeaderText = "Pshunt (MW)"
+      .Columns("QS").HeaderText = "Qshunt (MVAr)"
     End With
   End Sub
 

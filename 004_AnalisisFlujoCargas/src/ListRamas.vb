@@ -12,24 +12,24 @@ Public Class ListRamas
 
     ' Columns are looked up by the query aliases, so headers can only be set after requery().
     With Me.DataGridView1
-      With .Columns("idLinea")
+      With .Columns("IDLINEA")
         .HeaderText = "Nombre"
         .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
       End With
-      With .Columns("idnudo1")
+      With .Columns("IDNUDO1")
         .HeaderText = "Nudo origen"
         .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
       End With
-      With .Columns("idnudo2")
+      With .Columns("IDNUDO2")
         .HeaderText = "Nudo destino"
         .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
       End With
-      .Columns("Pnudo1").HeaderText = "P (MW)"
-      .Columns("Qnudo1").HeaderText = "Q (MVAr)"
+      .Columns("PNUDO1").HeaderText = "P (MW)"
+      .Columns("QNUDO1").HeaderText = "Q (MVAr)"
       .Columns("S12").HeaderText = "S (MVA)"
-      .Columns("ploss").HeaderText = "Pérd.(MW)"
-      .Columns("qloss").HeaderText = "Pérd. (MVAr)"
-      .Columns("sn").HeaderText = "S Nominal(MVA)"
+      .Columns("Ploss").HeaderText = "Pérd.(MW)"
+      .Columns("Qloss").HeaderText = "Pérd. (MVAr)"
+      .Columns("SN").HeaderText = "S Nominal(MVA)"
       .DefaultCellStyle.Format = formatoDecimal
       .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
     End With

@@ -8,9 +8,9 @@ Public Class ListShunts
     requery()
     ' Headers are set after requery() because the columns come from the query aliases.
     With Me.DataGridView1
-      .Columns("idshunt").HeaderText = "Nombre"
+      .Columns("IDSHUNT").HeaderText = "Nombre"
       .Columns("Ps").HeaderText = "P (MW)"
-      .Columns("qs").HeaderText = "Q (MVAr)"
+      .Columns("Qs").HeaderText = "Q (MVAr)"
       .DefaultCellStyle.Format = formatoDecimal
     End With
 
