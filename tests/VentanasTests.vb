@@ -38,4 +38,115 @@ Public Class VentanasTests
         Assert.Equal(2, Filas(New ListTransformadores).Length)
         Assert.Equal(2, Filas(New frmListadoDatosLineas).Length)
     End Sub
+
+    <Fact>
+    Public Sub ElArchivoDeMainLlenaElArbol()
+        RedElectricaTests.NuevaRed()
+        Dim ventana As MAIN = Principal
+        ventana.Show()
+        Assert.False(ventana.EquiposToolStripMenuItem.Enabled)
+        ventana.archivo = miRed.Archivo
+        Assert.Equal({"N1", "N2", "N3"}, ventana.RedTreeView1.Nodes("Nudos").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+        Assert.Equal("L13(N1,N3)", ventana.RedTreeView1.Nodes("Lineas").Nodes("L13").Text)
+        Assert.Equal("C3(N3)", ventana.RedTreeView1.Nodes("Cargas").Nodes("C3").Text)
+    End Sub
+
+    ''' <summary>A record added as the navigator's add button and the user's typing do, then Aceptar.</summary>
+    Private Shared Sub Anadir(ByVal dialogo As frmDatos, ByVal fuente As BindingSource, ByVal ParamArray cajas() As Object)
+        dialogo.Show()
+        fuente.AddNew()
+        For i As Integer = 0 To cajas.Length - 1 Step 2
+            CType(cajas(i), Control).Text = cajas(i + 1)
+        Next
+        dialogo.btnAceptar.PerformClick()
+        dialogo.Close()
+    End Sub
+
+    Private Shared Sub Borrar(ByVal dialogo As frmDatos, ByVal fuente As BindingSource, ByVal campo As String, ByVal id As String)
+        dialogo.Show()
+        fuente.Position = fuente.Find(campo, id)
+        dialogo.btnBorrar.PerformClick()
+        dialogo.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CadaEditorAnadeYBorraRegistrosEnElArchivo()
+        AbrirRedResuelta()
+        Dim g As New frmGENERADORES
+        Anadir(g, g.GENERADORESBindingSource, g.IDGENERADORTextBox, "G3", g.IDNUDOTextBox, "N3", g.PgTextBox, "10,5")
+        g = New frmGENERADORES
+        Borrar(g, g.GENERADORESBindingSource, "IDGENERADOR", "G2")
+        Dim c As New FrmCargas
+        Anadir(c, c.CARGASBindingSource, c.IDCARGATextBox, "C2", c.IDNUDOTextBox, "N2", c.PCARGATextBox1, "20", c.QCARGATextBox, "5")
+        c = New FrmCargas
+        Borrar(c, c.CARGASBindingSource, "IDCARGA", "C3")
+        Dim s As New frmSHUNTS
+        Anadir(s, s.SHUNTSBindingSource, s.IDSHUNTTextBox, "S2", s.IDNUDOTextBox, "N2", s.B, "0,1")
+        s = New frmSHUNTS
+        Borrar(s, s.SHUNTSBindingSource, "IDSHUNT", "S3")
+        Dim l As New FrmLINEAS
+        Anadir(l, l.LINEASBindingSource, l.IDLINEATextBox, "L23", l.IDNUDO1TextBox, "N2", l.IDNUDO2TextBox, "N3", l.XLINEATextBox, "0,2")
+        l = New FrmLINEAS
+        Borrar(l, l.LINEASBindingSource, "IDLINEA", "L12")
+        Dim t As New FrmTRANSFORMADORES
+        Anadir(t, t.TRANSFORMADORESBindingSource, t.IDTRAFOTextBox, "T13", t.IDNUDO1TextBox, "N1", t.IDNUDO2TextBox, "N3", t.XTRAFOTextBox, "0,1", t.TTRAFOTextBox, "1")
+        t = New FrmTRANSFORMADORES
+        Borrar(t, t.TRANSFORMADORESBindingSource, "IDTRAFO", "T23")
+        Dim n As New frmNUDOS
+        Anadir(n, n.NUDOSBindingSource, n.IDNUDOTextBox, "N4", n.TENSIONNOMINALTextBox, "132", n.TENSIONMODULOTextBox, "1,01")
+        n = New frmNUDOS
+        Borrar(n, n.NUDOSBindingSource, "IDNUDO", "N1")
+
+        Dim ds As redelectricaDataSet = RedElectricaTests.Leer()
+        Assert.Equal(10.5, ds.GENERADORES.FindByIDGENERADOR("G3").Pg)
+        Assert.Null(ds.GENERADORES.FindByIDGENERADOR("G2"))
+        Assert.Equal({"C2"}, ds.CARGAS.Select(Function(r) r.IDCARGA))
+        Assert.Equal(20, ds.CARGAS(0).PCARGA)
+        Assert.Equal({"S2"}, ds.SHUNTS.Select(Function(r) r.IDSHUNT))
+        Assert.Equal(0.1, ds.SHUNTS(0).B)
+        Assert.Equal({"L23"}, ds.LINEAS.Select(Function(r) r.IDLINEA))
+        Assert.Equal("N3", ds.LINEAS(0).IDNUDO2)
+        ' N1 went last, and its transformer T13 with it.
+        Assert.Equal(0, ds.TRANSFORMADORES.Count)
+        Assert.Equal({"N2", "N3", "N4"}, ds.NUDOS.Select(Function(r) r.IDNUDO).OrderBy(Function(i) i))
+        Assert.Equal(132, ds.NUDOS.FindByIDNUDO("N4").TENSIONNOMINAL)
+        Assert.Equal(1.01, ds.NUDOS.FindByIDNUDO("N4").TENSIONMODULO)
+    End Sub
+
+    <Fact>
+    Public Sub ParametrosGuardaSusValores()
+        AbrirRedResuelta()
+        Dim parametros As FrmParametros = Global.AnalisisFlujoCargas.My.MyProject.Forms.FrmParametros
+        parametros.Show()
+        parametros.TOLERANCIATextBox.Text = "0,001"
+        parametros.MAXITERACIONESTextBox.Text = "20"
+        parametros.ValidateChildren()
+        parametros.btnAceptar.PerformClick()
+        parametros.Hide()
+        Dim fila As redelectricaDataSet.PARAMETROSFCRow = RedElectricaTests.Leer().PARAMETROSFC(0)
+        Assert.Equal(0.001, fila.TOLERANCIA)
+        Assert.Equal(20, fila.MAXITERACIONES)
+    End Sub
+
+    <Fact>
+    Public Sub YbusJacobianaEInformeLlenanSusRejillas()
+        AbrirRedResuelta()
+        Dim ybus As New ListMatrizYbus
+        ybus.Show()
+        Assert.Equal("N1", ybus.DataGridView1.Rows(0).Cells(0).Value)
+        Assert.Equal("N2", ybus.DataGridView1.Columns(2).HeaderText)
+        Assert.NotNull(ybus.DataGridView1.Rows(1).Cells(3).Value)
+        Dim jacobiana As New ListJacobiana
+        jacobiana.Show()
+        Dim etiquetas As Object() = jacobiana.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells(0).Value).ToArray()
+        Assert.Equal({"N2 (P)", "N3 (P)", "N2 (Q)", "N3 (Q)", Nothing}, etiquetas)
+        Assert.Equal("N3 (volt)", jacobiana.DataGridView1.Columns(4).HeaderText)
+        Dim informe As New listInforme
+        informe.Show()
+        Dim filas As String() = informe.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CStr(f.Cells(0).Value) & "|" & CStr(f.Cells(1).Value)).ToArray()
+        Assert.Equal("PARAMETROS|", filas(0))
+        Assert.Contains("N2|PV", filas)
+        Assert.Contains("N1|OSC", filas)
+        Assert.Contains("N2|N3", filas)
+    End Sub
 End Class

@@ -148,7 +148,7 @@ Partial Class FrmCargas
         '
         'CONEXIONCheckBox
         '
-        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CARGASBindingSource, "CONEXION", True))
+        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CARGASBindingSource, "CONEXION", True))
         Me.CONEXIONCheckBox.Location = New System.Drawing.Point(276, 56)
         Me.CONEXIONCheckBox.Name = "CONEXIONCheckBox"
         Me.CONEXIONCheckBox.Size = New System.Drawing.Size(104, 24)

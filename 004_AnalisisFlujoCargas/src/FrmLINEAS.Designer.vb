@@ -372,7 +372,7 @@ Partial Class FrmLINEAS
         '
         'CONEXIONCheckBox
         '
-        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.LINEASBindingSource, "CONEXION", True))
+        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.LINEASBindingSource, "CONEXION", True))
         Me.CONEXIONCheckBox.Location = New System.Drawing.Point(326, 42)
         Me.CONEXIONCheckBox.Name = "CONEXIONCheckBox"
         Me.CONEXIONCheckBox.Size = New System.Drawing.Size(121, 24)

@@ -78,7 +78,7 @@ Public Class FrmListado
         ' Appends one more digit of the same kind, e.g. "0.0000" becomes "0.00000".
         formatoDecimal = formatoDecimal.Insert(formatoDecimal.Length, mantisaTipo)
         DataGridView1.DefaultCellStyle.Format = formatoDecimal
-        Me.Invalidate()
+        DataGridView1.Invalidate()
     End Sub
 
     Public Sub btnReducirDecimales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReducirDecimales.Click
@@ -88,7 +88,7 @@ Public Class FrmListado
             formatoDecimal = formatoDecimal.Remove(2, 1)
         End If
         DataGridView1.DefaultCellStyle.Format = formatoDecimal
-        Me.Invalidate()
+        DataGridView1.Invalidate()
     End Sub
 
     Private Sub frmListadoContinuo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -29,7 +29,7 @@ Public Class ListJacobiana
     jac = red.getJacobiana
     n = jac.filas()
     DataGridView1.ColumnCount = n + 1
-    DataGridView1.RowCount = n
+    DataGridView1.RowCount = n + 1
 
     For i = 0 To n - 1
       For j = 0 To n - 1 ' 1 tiene en cuenta la columna de numeros que se inserta
@@ -52,7 +52,7 @@ Public Class ListJacobiana
       If nudo.tipoNudo <> SistemasElectricos.TIPONUDO.OSCILANTE Then
         DataGridView1.Columns(k + 1).HeaderText = nudo.id & " (ang.)"
         DataGridView1.Rows(k).Cells(0).Value = nudo.id & " (P)"
-        DataGridView1.Columns(i + k1 - 1).HeaderText = nudo.id & " (volt)"
+        DataGridView1.Columns(k + k1).HeaderText = nudo.id & " (volt)"
         DataGridView1.Rows(k + k1 - 1).Cells(0).Value = nudo.id & " (Q)"
         k = k + 1
       End If

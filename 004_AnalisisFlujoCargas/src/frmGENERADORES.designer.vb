@@ -198,7 +198,7 @@ Partial Class frmGENERADORES
         '
         'VregulCheckBox
         '
-        Me.VregulCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.GENERADORESBindingSource, "Vregul", True))
+        Me.VregulCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.GENERADORESBindingSource, "Vregul", True))
         Me.VregulCheckBox.Location = New System.Drawing.Point(17, 95)
         Me.VregulCheckBox.Name = "VregulCheckBox"
         Me.VregulCheckBox.Size = New System.Drawing.Size(113, 37)
@@ -257,7 +257,7 @@ Partial Class frmGENERADORES
         '
         'CONEXIONCheckBox
         '
-        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.GENERADORESBindingSource, "CONEXION", True))
+        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.GENERADORESBindingSource, "CONEXION", True))
         Me.CONEXIONCheckBox.Location = New System.Drawing.Point(15, 135)
         Me.CONEXIONCheckBox.Name = "CONEXIONCheckBox"
         Me.CONEXIONCheckBox.Size = New System.Drawing.Size(121, 24)

@@ -204,7 +204,7 @@ Partial Class frmSHUNTS
         '
         'CONEXIONCheckBox
         '
-        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SHUNTSBindingSource, "CONEXION", True))
+        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SHUNTSBindingSource, "CONEXION", True))
         Me.CONEXIONCheckBox.Location = New System.Drawing.Point(238, 72)
         Me.CONEXIONCheckBox.Name = "CONEXIONCheckBox"
         Me.CONEXIONCheckBox.Size = New System.Drawing.Size(104, 24)

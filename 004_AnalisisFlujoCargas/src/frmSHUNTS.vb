@@ -6,6 +6,7 @@ Public Class frmSHUNTS
         InitializeComponent()
         ' Must follow InitializeComponent, which creates the adapter.
         SHUNTSTableAdapter.Connection.ConnectionString = cadenaDeConexion
+        NUDOSTableAdapter.Connection.ConnectionString = cadenaDeConexion
     End Sub
 
     Private Sub SHUNTS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -334,7 +334,7 @@ Partial Class FrmTRANSFORMADORES
         '
         'CONEXIONCheckBox
         '
-        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TRANSFORMADORESBindingSource, "CONEXION", True))
+        Me.CONEXIONCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TRANSFORMADORESBindingSource, "CONEXION", True))
         Me.CONEXIONCheckBox.Location = New System.Drawing.Point(260, 49)
         Me.CONEXIONCheckBox.Name = "CONEXIONCheckBox"
         Me.CONEXIONCheckBox.Size = New System.Drawing.Size(121, 24)
