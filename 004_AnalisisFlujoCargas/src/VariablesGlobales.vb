@@ -146,7 +146,7 @@ Module VariablesGlobales
         form.open("")
         If form.DialogResult = Windows.Forms.DialogResult.OK Then
             FormPanelUnifilar.updateCargas()
-            MAIN.RedTreeView1.addcarga(form.IDCARGATextBox.Text, form.IDCARGATextBox.Text)
+            MAIN.RedTreeView1.addcarga(form.IDCARGATextBox.Text, form.IDNUDOTextBox.Text)
             MAIN.Refresh()
         Else
             miRed.deleteCarga("")
