@@ -134,7 +134,7 @@ Public Class RedElectricaTests
         Assert.Contains("B3", ds.NUDOSCOORDENADAS.Select(Function(c) c.IDNUDO))
     End Sub
 
-    Private Shared Function Contenido() As String()
+    Friend Shared Function Contenido() As String()
         Dim ds As redelectricaDataSet = Leer()
         Dim filas As New List(Of String)
         For Each n As redelectricaDataSet.NUDOSRow In ds.NUDOS

@@ -131,6 +131,7 @@ Public Class SistemaElectrico
 
 
     Private Sub cargarFlujo(ByVal f As FlujoDeCargas)
+        f.setMatlab(useMatLab)
         ' Nodes go in before the elements that reference them.
         For Each n As Nudo In nudos.Values
             f.add(n)

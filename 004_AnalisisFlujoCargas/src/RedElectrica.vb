@@ -532,7 +532,7 @@ Public Class RedElectrica
         Try
             'Creamos la Base de Datos
             If Dir("c:\flujocargas\temp.mdb") <> "" Then Kill("c:\flujocargas\temp.mdb")
-            CrearArchivo("C:\FLUJOCARGAS\TEMP.MDB")
+            CrearArchivo("c:\flujocargas\temp.mdb")
             Me.Archivo = "c:\flujocargas\temp.mdb"
 
             'Leyendo Parametros bases
