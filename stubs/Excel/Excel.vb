@@ -192,25 +192,29 @@ Public Class Rango
         Me.celdas = celdas
     End Sub
 
+    Private fuente As Fuente
+
     ''' <summary>One font for the whole range, given to each of its cells.</summary>
     Public ReadOnly Property Font As Fuente
         Get
-            Dim libro As IWorkbook = hoja.hoja.Workbook
-            Dim fuente As IFont = libro.CreateFont()
-            Dim estilo As ICellStyle = libro.CreateCellStyle()
-            estilo.SetFont(fuente)
-            For fila As Integer = celdas.FirstRow To celdas.LastRow
-                For columna As Integer = celdas.FirstColumn To celdas.LastColumn
-                    hoja.Buscar(fila + 1, columna + 1).CellStyle = estilo
+            If fuente Is Nothing Then
+                Dim libro As IWorkbook = hoja.hoja.Workbook
+                Dim estilo As ICellStyle = libro.CreateCellStyle()
+                fuente = New Fuente(libro.CreateFont())
+                estilo.SetFont(fuente.fuente)
+                For fila As Integer = celdas.FirstRow To celdas.LastRow
+                    For columna As Integer = celdas.FirstColumn To celdas.LastColumn
+                        hoja.Buscar(fila + 1, columna + 1).CellStyle = estilo
+                    Next
                 Next
-            Next
-            Return New Fuente(fuente)
+            End If
+            Return fuente
         End Get
     End Property
 End Class
 
 Public Class Fuente
-    Private ReadOnly fuente As IFont
+    Friend ReadOnly fuente As IFont
 
     Friend Sub New(ByVal fuente As IFont)
         Me.fuente = fuente
