@@ -25,7 +25,7 @@ Public Class RedElectricaTests
         miRed.addshunt("S3", "N3", 0, 0.05)
         miRed.addLinea("L12", "N1", "N2", 0.02, 0.06, 0, 0.06)
         miRed.addLinea("L13", "N1", "N3", 0.08, 0.24, 0, 0.05)
-        miRed.addtrafo("T23", "N2", "N3", 0, 0.1, 1, 0)
+        miRed.addtrafo("T23", "N2", "N3", 0, 0.1, 1.05, 0)
         miRed.addCoordenada("N1", 100, 100, tipoEquipo.NUDO)
         miRed.addCoordenada("N2", 300, 100, tipoEquipo.NUDO)
         miRed.addCoordenada("N3", 200, 250, tipoEquipo.NUDO, 90)
@@ -150,7 +150,7 @@ Public Class RedElectricaTests
             filas.Add(l.IDNUDO1.Trim() & "-" & l.IDNUDO2.Trim() & " L " & l.RLINEA & " " & l.XLINEA & " " & l.BLINEA)
         Next
         For Each t As redelectricaDataSet.TRANSFORMADORESRow In ds.TRANSFORMADORES
-            filas.Add(t.IDNUDO1.Trim() & "-" & t.IDNUDO2.Trim() & " T " & t.XTRAFO & " " & t.TTRAFO)
+            filas.Add(t.IDNUDO1.Trim() & "-" & t.IDNUDO2.Trim() & " T " & t.XTRAFO & " " & t.TTRAFO & " " & t.TANGTRAFO)
         Next
         Return filas.ToArray()
     End Function
@@ -160,7 +160,7 @@ Public Class RedElectricaTests
         miRed.importarDeText("datos/tres.cf")
         Dim importado() As String = Contenido()
         Assert.Equal({"Uno 3 220", "Dos 2 220", "Tres 0 220", "Tres carga 100 40", "Tres shunt 0,05",
-                      "Uno-Dos L 0,02 0,06 0,06", "Uno-Tres L 0,08 0,24 0,05", "Dos-Tres T 0,1 0,98"}, importado)
+                      "Dos-Tres L 0,08 0,24 0,05", "Uno-Dos L 0,02 0,06 0,06", "Uno-Tres T 0,1 0,975 -3,5"}, importado)
         Dim exportado As String = IO.Path.Combine(IO.Path.GetTempPath(), "exportado.cf")
         miRed.ExportToText(exportado)
         miRed.importarDeText(exportado)

@@ -149,28 +149,56 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function Fill(ByVal ds As DataSet, ByVal tabla As String) As Integer
-            Return Llenar(Function(a) a.Fill(ds, tabla))
+            Return Llenar(If(ds.Tables(tabla), ds.Tables.Add(tabla)), Function(a) a.Fill(ds, tabla))
         End Function
 
         Public Function Fill(ByVal tabla As DataTable) As Integer
-            Return Llenar(Function(a) a.Fill(tabla))
+            Return Llenar(tabla, Function(a) a.Fill(tabla))
         End Function
 
         ''' <summary>
         ''' A closed connection is opened for the fill and closed again, as ADO.NET adapters do.
         ''' </summary>
-        Private Function Llenar(ByVal accion As Func(Of SqliteDataAdapter, Integer)) As Integer
+        Private Function Llenar(ByVal tabla As DataTable, ByVal accion As Func(Of SqliteDataAdapter, Integer)) As Integer
             Dim conexion As OleDbConnection = SelectCommand.Connection
             Dim abierta As Boolean = conexion.State = ConnectionState.Open
             If Not abierta Then conexion.Open()
             Try
                 Using c As SqliteCommand = SelectCommand.Sqlite(), a As New SqliteDataAdapter(c)
+                    TiparColumnas(c, tabla)
                     Return accion(a)
                 End Using
             Finally
                 If Not abierta Then conexion.Close()
             End Try
         End Function
+
+        ''' <summary>
+        ''' Jet types a column by all its values (whole and fractional numbers make a Double, as in
+        ''' a UNION of 1 AS T and a tap); SQLite's adapter types it by the first row and rounds the
+        ''' rest. The columns the table lacks are added with Jet's type before the fill.
+        ''' </summary>
+        Private Shared Sub TiparColumnas(ByVal c As SqliteCommand, ByVal tabla As DataTable)
+            Using r As SqliteDataReader = c.ExecuteReader()
+                Dim tipos(r.FieldCount - 1) As Type
+                While r.Read()
+                    For i As Integer = 0 To r.FieldCount - 1
+                        If r.IsDBNull(i) Then Continue For
+                        Dim tipo As Type = r.GetValue(i).GetType()
+                        If tipos(i) Is Nothing OrElse tipos(i) Is tipo Then
+                            tipos(i) = tipo
+                        ElseIf {tipos(i), tipo}.All(Function(t) t Is GetType(Long) OrElse t Is GetType(Double)) Then
+                            tipos(i) = GetType(Double)
+                        Else
+                            tipos(i) = GetType(Object)
+                        End If
+                    Next
+                End While
+                For i As Integer = 0 To r.FieldCount - 1
+                    If tipos(i) IsNot Nothing AndAlso Not tabla.Columns.Contains(r.GetName(i)) Then tabla.Columns.Add(r.GetName(i), tipos(i))
+                Next
+            End Using
+        End Sub
     End Class
 
     ''' <summary>
