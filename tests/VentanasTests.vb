@@ -114,13 +114,75 @@ Public Class VentanasTests
     End Sub
 
     <Fact>
+    Public Sub RecorrerLosNudosNoCambiaSuTipoYMarcarMueveElSlack()
+        AbrirRedResuelta()
+        Dim n As New frmNUDOS
+        n.Show()
+        Dim tipos As Integer() = RedElectricaTests.Leer().NUDOS.Select(Function(r) r.TIPONUDO).ToArray()
+        For Each posicion As Integer In {1, 2, 1, 0, 1}
+            n.NUDOSBindingSource.Position = posicion
+            Assert.Equal(tipos(posicion) = 3, n.CheckBox1.Checked)
+        Next
+        n.btnAceptar.PerformClick()
+        n.Close()
+        Assert.Equal(tipos, RedElectricaTests.Leer().NUDOS.Select(Function(r) r.TIPONUDO))
+        n = New frmNUDOS
+        n.Show()
+        n.NUDOSBindingSource.Position = 2
+        n.CheckBox1.Checked = True
+        n.btnAceptar.PerformClick()
+        n.Close()
+        Assert.Equal({0, 2, 3}, RedElectricaTests.Leer().NUDOS.Select(Function(r) r.TIPONUDO))
+    End Sub
+
+    <Fact>
+    Public Sub DosCargasNuevasEnUnaAperturaSeGuardanAmbas()
+        AbrirRedResuelta()
+        Dim c As New FrmCargas
+        c.Show()
+        For Each carga As String() In {New String() {"C4", "N2", "10", "2"}, New String() {"C5", "N1", "30", "4"}}
+            c.CARGASBindingSource.AddNew()
+            Assert.Equal("", c.IDCARGATextBox.Text)
+            c.IDCARGATextBox.Text = carga(0)
+            c.IDNUDOTextBox.Text = carga(1)
+            c.PCARGATextBox1.Text = carga(2)
+            c.QCARGATextBox.Text = carga(3)
+        Next
+        c.btnAceptar.PerformClick()
+        c.Close()
+        Dim cargas As redelectricaDataSet.CARGASDataTable = RedElectricaTests.Leer().CARGAS
+        Assert.Equal({"C3", "C4", "C5"}, cargas.Select(Function(r) r.IDCARGA).OrderBy(Function(i) i))
+        Assert.Equal("N2 10 2", cargas.FindByIDCARGA("C4").IDNUDO & " " & cargas.FindByIDCARGA("C4").PCARGA & " " & cargas.FindByIDCARGA("C4").QCARGA)
+        Assert.Equal("N1 30 4", cargas.FindByIDCARGA("C5").IDNUDO & " " & cargas.FindByIDCARGA("C5").PCARGA & " " & cargas.FindByIDCARGA("C5").QCARGA)
+    End Sub
+
+    <Fact>
+    Public Sub BorrarUnNudoQuitaSuShuntDelArbol()
+        AbrirRedResuelta()
+        Dim n As New frmNUDOS
+        Borrar(n, n.NUDOSBindingSource, "IDNUDO", "N3")
+        Assert.Equal(0, Principal.RedTreeView1.Nodes("Shunts").Nodes.Count)
+        Assert.Equal(0, Principal.RedTreeView1.Nodes("Cargas").Nodes.Count)
+    End Sub
+
+    ''' <summary>Characters typed into a box as the window system hands them in (WM_CHAR).</summary>
+    Private Shared Sub Teclear(ByVal caja As Control, ByVal texto As String)
+        Dim procesar As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each letra As Char In texto
+            procesar.Invoke(caja, {Message.Create(caja.Handle, &H102, New IntPtr(AscW(letra)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ParametrosGuardaSusValores()
         AbrirRedResuelta()
         Dim parametros As FrmParametros = Global.AnalisisFlujoCargas.My.MyProject.Forms.FrmParametros
         parametros.Show()
-        parametros.TOLERANCIATextBox.Text = "0,001"
-        parametros.MAXITERACIONESTextBox.Text = "20"
-        parametros.ValidateChildren()
+        ' Typed as a user does, with a period.
+        parametros.TOLERANCIATextBox.SelectAll()
+        Teclear(parametros.TOLERANCIATextBox, "0.001")
+        parametros.MAXITERACIONESTextBox.SelectAll()
+        Teclear(parametros.MAXITERACIONESTextBox, "20")
         parametros.btnAceptar.PerformClick()
         parametros.Hide()
         Dim fila As redelectricaDataSet.PARAMETROSFCRow = RedElectricaTests.Leer().PARAMETROSFC(0)

@@ -12,11 +12,11 @@ Partial Class FrmParametros
         Me.PARAMETROSFCBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PARAMETROSFCTableAdapter = New AnalisisFlujoCargas.redelectricaDataSetTableAdapters.PARAMETROSFCTableAdapter
         Me.TOLERANCIALabel = New System.Windows.Forms.Label
-        Me.TOLERANCIATextBox = New System.Windows.Forms.TextBox
+        Me.TOLERANCIATextBox = New AnalisisFlujoCargas.NumericTextBox
         Me.MAXITERACIONESLabel = New System.Windows.Forms.Label
-        Me.MAXITERACIONESTextBox = New System.Windows.Forms.TextBox
+        Me.MAXITERACIONESTextBox = New AnalisisFlujoCargas.NumericTextBox
         Me.SBASELabel = New System.Windows.Forms.Label
-        Me.SBASETextBox = New System.Windows.Forms.TextBox
+        Me.SBASETextBox = New AnalisisFlujoCargas.NumericTextBox
         Me.USEMATLABCheckBox = New System.Windows.Forms.CheckBox
         Me.btnAceptar = New System.Windows.Forms.Button
         Me.btnCancelar = New System.Windows.Forms.Button
@@ -94,6 +94,7 @@ Partial Class FrmParametros
         '
         'btnCancelar
         '
+        Me.btnCancelar.CausesValidation = False
         Me.btnCancelar.Location = New System.Drawing.Point(185, 126)
         Me.btnCancelar.Name = "btnCancelar"
         Me.btnCancelar.Size = New System.Drawing.Size(75, 23)
@@ -128,11 +129,11 @@ Partial Class FrmParametros
     Friend WithEvents PARAMETROSFCBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PARAMETROSFCTableAdapter As AnalisisFlujoCargas.redelectricaDataSetTableAdapters.PARAMETROSFCTableAdapter
     Friend WithEvents TOLERANCIALabel As System.Windows.Forms.Label
-    Friend WithEvents TOLERANCIATextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TOLERANCIATextBox As AnalisisFlujoCargas.NumericTextBox
     Friend WithEvents MAXITERACIONESLabel As System.Windows.Forms.Label
-    Friend WithEvents MAXITERACIONESTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MAXITERACIONESTextBox As AnalisisFlujoCargas.NumericTextBox
     Friend WithEvents SBASELabel As System.Windows.Forms.Label
-    Friend WithEvents SBASETextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SBASETextBox As AnalisisFlujoCargas.NumericTextBox
     Friend WithEvents USEMATLABCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents btnAceptar As System.Windows.Forms.Button
     Friend WithEvents btnCancelar As System.Windows.Forms.Button

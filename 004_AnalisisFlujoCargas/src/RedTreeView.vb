@@ -95,7 +95,7 @@ Public Class RedTreeView
                 i = nodohijo.Text.IndexOf("(")
                 iparentesis = nodohijo.Text.IndexOf(")")
                 If nodohijo.Text.Substring(i + 1, iparentesis - i - 1) = idnudo Then
-                    Nodes("cargas").Nodes.Remove(nodohijo)
+                    Nodes("shunts").Nodes.Remove(nodohijo)
                 End If
             Next nodohijo
         End If

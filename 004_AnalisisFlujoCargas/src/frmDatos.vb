@@ -44,8 +44,18 @@ Public Class frmDatos
                     AddHandler fuente.ListChanged, AddressOf irAlAnadido
                 End If
             End If
+            Dim marca As Binding = control.DataBindings("Checked")
+            If marca IsNot Nothing Then AddHandler marca.Format, AddressOf nuloSinMarcar
             enlazar(control, fuentes)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' An empty check (a new load has no CONEXION) shows unticked, as .NET shows it; Mono cannot put
+    ''' DBNull into Checked and leaves the other boxes on the previous record.
+    ''' </summary>
+    Private Sub nuloSinMarcar(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) Then e.Value = False
     End Sub
 
     Private Sub escribirTexto(ByVal sender As Object, ByVal e As EventArgs)

@@ -116,6 +116,8 @@ Public Class frmNUDOS
     End Sub
 
     Private Sub NUDosbindingsource1_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDOSBindingSource.CurrentChanged
+        ' Mono raises this before its bindings show the new record; .NET after.
+        TIPONUDOTextBox.DataBindings("Text").ReadValue()
 
         ' Checking the box here re-runs CheckedChanged. If this row is already the slack, it is
         ' set to 0 and then back to 3.
