@@ -86,4 +86,22 @@ Public Class PanelTests
         Assert.StartsWith("N3  " & Format(n3.TENSIONMODULO, "0.0000") & " pu", rotulos("N3"))
         Assert.Matches("^L13  P=[1-9]", rotulos("L13"))
     End Sub
+
+    <Fact>
+    Public Sub CerradoPorElUsuarioVuelveAVerseConSuDiagrama()
+        RedElectricaTests.NuevaRed()
+        Dim principal As MAIN = VentanasTests.Principal
+        principal.Show()
+        principal.archivo = miRed.Archivo
+        Dim panelAbierto As FormPanelUnifilar = Panel
+        panelAbierto.Show()
+        panelAbierto.Close()
+        Assert.False(panelAbierto.Visible)
+        principal.VerPanelUnifilarToolStripMenuItem.PerformClick()
+        Assert.Same(panelAbierto, Panel)
+        Assert.True(Panel.Visible)
+        Assert.Same(principal, Panel.MdiParent)
+        Dim privado As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Assert.Equal(4, GetType(InterfaceGrafica.formPanelUnifilar).GetField("dibujos", privado).GetValue(Panel).Count)
+    End Sub
 End Class

@@ -138,6 +138,18 @@ Namespace Global.InterfaceGrafica
             lienzo.Invalidate()
         End Sub
 
+        ''' <summary>
+        ''' A close by the user hides the panel, so that it can be shown again with the study drawn;
+        ''' leaving the program still closes it.
+        ''' </summary>
+        Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+            If e.CloseReason = CloseReason.UserClosing Then
+                e.Cancel = True
+                Hide()
+            End If
+            MyBase.OnFormClosing(e)
+        End Sub
+
         Private Sub lienzo_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles lienzo.Paint
             Dim g As Graphics = e.Graphics
             g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
@@ -155,7 +167,11 @@ Namespace Global.InterfaceGrafica
                             g.DrawEllipse(Pens.Black, m.X - RADIO - 5, m.Y - RADIO, 2 * RADIO, 2 * RADIO)
                             g.DrawEllipse(Pens.Black, m.X - RADIO + 5, m.Y - RADIO, 2 * RADIO, 2 * RADIO)
                         End If
-                        g.DrawString(d.rotulo, Font, Brushes.DarkGreen, p.X + 4, p.Y + 4)
+                        If d.puntos.Count > 1 Then
+                            ' At the middle of the path, clear of the bus labels and of the symbol.
+                            Dim i As Integer = d.puntos.Count \ 2
+                            g.DrawString(d.rotulo, Font, Brushes.DarkGreen, (d.puntos(i - 1).X + d.puntos(i).X) \ 2 + 2 * RADIO, (d.puntos(i - 1).Y + d.puntos(i).Y) \ 2 + RADIO)
+                        End If
                     Case Else
                         If d.puntos.Count > 1 Then g.DrawLine(Pens.Black, p, d.puntos(1))
                         Dim r As New Rectangle(p.X - RADIO, p.Y - RADIO, 2 * RADIO, 2 * RADIO)
