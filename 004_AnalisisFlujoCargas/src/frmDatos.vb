@@ -51,8 +51,8 @@ Public Class frmDatos
     End Sub
 
     ''' <summary>
-    ''' An empty check (a new load has no CONEXION) shows unticked, as .NET shows it; Mono cannot put
-    ''' DBNull into Checked and leaves the other boxes on the previous record.
+    ''' An empty check (a new load has no CONEXION) shows unticked, as .NET shows it blank; Mono
+    ''' cannot put DBNull into Checked and leaves the other boxes on the previous record.
     ''' </summary>
     Private Sub nuloSinMarcar(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If IsDBNull(e.Value) Then e.Value = False
