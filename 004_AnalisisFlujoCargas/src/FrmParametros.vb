@@ -10,12 +10,6 @@ Public Class FrmParametros
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         Try
-            ' .NET's EndEdit takes the value of every box; Mono's takes none.
-            For Each caja As Control In Controls
-                For Each enlace As Binding In caja.DataBindings
-                    enlace.WriteValue()
-                Next
-            Next
             Me.PARAMETROSFCBindingSource.EndEdit()
             Me.PARAMETROSFCTableAdapter.Update(Me.RedelectricaDataSet.PARAMETROSFC)
             Me.DialogResult = Windows.Forms.DialogResult.OK
