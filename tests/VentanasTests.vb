@@ -154,6 +154,11 @@ Public Class VentanasTests
         Assert.Equal({"C3", "C4", "C5"}, cargas.Select(Function(r) r.IDCARGA).OrderBy(Function(i) i))
         Assert.Equal("N2 10 2", cargas.FindByIDCARGA("C4").IDNUDO & " " & cargas.FindByIDCARGA("C4").PCARGA & " " & cargas.FindByIDCARGA("C4").QCARGA)
         Assert.Equal("N1 30 4", cargas.FindByIDCARGA("C5").IDNUDO & " " & cargas.FindByIDCARGA("C5").PCARGA & " " & cargas.FindByIDCARGA("C5").QCARGA)
+        ' Conectada was left unticked: both are stored as not connected and the solve leaves them out.
+        Assert.False(cargas.FindByIDCARGA("C4").CONEXION Or cargas.FindByIDCARGA("C5").CONEXION)
+        Dim angulo As Double = RedElectricaTests.Leer().NUDOS.FindByIDNUDO("N3").TENSIONARGUMENTO
+        RedElectricaTests.Resolver()
+        Assert.Equal(angulo, RedElectricaTests.Leer().NUDOS.FindByIDNUDO("N3").TENSIONARGUMENTO, 9)
     End Sub
 
     <Fact>

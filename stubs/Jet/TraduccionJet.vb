@@ -8,6 +8,9 @@ Namespace Global.System.Data.OleDb
         Private Const Opciones As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
 
         Function Traducir(ByVal sql As String) As String
+            ' Jet's Yes/No holds no Null: a Null written to it is stored as No.
+            sql = Regex.Replace(sql, "\bYESNO(\s+DEFAULT\s+\w+)?", Function(m) "YESNO NOT NULL ON CONFLICT REPLACE" &
+                If(m.Groups(1).Success, m.Groups(1).Value, " DEFAULT 0"), Opciones)
             ' Jet's True is -1.
             sql = Regex.Replace(sql, "\bDEFAULT\s+NO\b", "DEFAULT 0", Opciones)
             sql = Regex.Replace(sql, "\btrue\b", "-1", Opciones)
