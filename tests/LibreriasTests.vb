@@ -53,6 +53,64 @@ Public Class FlujoCargasTests
         Assert.True(red.nudo("2").U.modulo > 1.02)
     End Sub
 
+    ''' <summary>
+    ''' The counts that size the equations: a second generator on a PV bus, and an isolated bus
+    ''' listed before the only other bus, a PV one, in the fast decoupled method.
+    ''' </summary>
+    <Fact>
+    Public Sub LosNudosPVYAisladosSeCuentanUnaVez()
+        Dim simple As SistemaElectrico = RedTresNudos(-1)
+        Dim doble As SistemaElectrico = RedTresNudos(-1)
+        doble.addGenerador("G2b", "2", 1.02, 0, 0, 2, 0, 1, -1)
+        Assert.True(simple.ResolverFlujoCargarNR())
+        Assert.True(doble.ResolverFlujoCargarNR())
+        Assert.Equal(simple.nudo("3").U.argumento, doble.nudo("3").U.argumento, 6)
+
+        Dim nr As New SistemaElectrico(3)
+        Dim nrd As New SistemaElectrico(3)
+        For Each red As SistemaElectrico In New SistemaElectrico() {nr, nrd}
+            red.addNudo("A", TIPONUDO.OSCILANTE, 1, 0, 20)
+            red.addNudo("X", TIPONUDO.PQ, 1, 0, 20)
+            red.addNudo("B", TIPONUDO.PQ, 1, 0, 20)
+            red.addGenerador("GA", "A", 1, 0, 0, 10, -10, 10, -10)
+            red.addGenerador("GB", "B", 1, 0.5, 0, 1, 0, 1, -1)
+            red.addLinea("AB", "A", "B", 0, 0.1, 0, 0)
+        Next
+        Assert.True(nr.ResolverFlujoCargarNR())
+        Assert.True(nrd.ResolverFlujoCargarNRD())
+        Assert.True(nr.nudo("B").U.argumento > 0.04)
+        Assert.Equal(nr.nudo("B").U.argumento, nrd.nudo("B").U.argumento, 4)
+    End Sub
+
+    ''' <summary>A solver solved twice with an isolated bus, then cleared and loaded anew.</summary>
+    <Fact>
+    Public Sub FlujoResueltoDosVecesYVaciado()
+        Dim f As New FlujoDeCargas(3)
+        f.addNudo("A", 3, 1, 0, 20)
+        f.addNudo("B", 0, 1, 0, 20)
+        f.addNudo("X", 0, 1, 0, 20)
+        f.addGenerador("A", 1, 0, 0, 10, -10, 10, -10)
+        f.addCarga("B", 0.5, 0.2)
+        f.addLinea("A", "B", 0.01, 0.1, 0, 0)
+        Assert.True(f.ResolverNewtonRaphson(20, 0.00001))
+        Dim pg As Double = f("A").Pg
+        Assert.True(f.ResolverNewtonRaphson(20, 0.00001))
+        Assert.Equal(pg, f("A").Pg, 6)
+        f.clear()
+        f.addNudo("A", 3, 1, 0, 20)
+        f.addNudo("B", 0, 1, 0, 20)
+        f.addLinea("A", "B", 0, 0.2, 0, 0)
+        Assert.Equal(-5, f.Y(0, 0).Imaginario, 9)
+        Assert.Equal(0, f.Y(0, 0).Real, 9)
+    End Sub
+
+    <Fact>
+    Public Sub ShuntConTensionGiradaDaSuPotencia()
+        Dim s As New Shunt("S", New Nudo("A", TIPONUDO.PQ, 1.05, 0.3, 20), 0.1, 0.2)
+        Assert.Equal(s.P(), s.S().Real, 9)
+        Assert.Equal(s.Q(), s.S().Imaginario, 9)
+    End Sub
+
     <Fact>
     Public Sub TieneIslasSoloConLaRedPartida()
         Dim conexa As New SistemaElectrico(3)
@@ -66,6 +124,7 @@ Public Class FlujoCargasTests
         conexa.addTrafo("BC", "B", "C", 0, 0.1, 1, 0)
         Assert.False(conexa.tieneIslas())
         Assert.True(partida.tieneIslas())
+        Assert.True(conexa.validar())
     End Sub
 End Class
 
@@ -149,5 +208,24 @@ Public Class TablaDatosTests
         t.Remove(0)
         Assert.Equal("C", t("c"))
         Assert.Equal(0, t.getIndex("c"))
+        Assert.False(t.Remove("z"))
+        Assert.Equal("C", t("c"))
+        Assert.Throws(Of KeyNotFoundException)(Function() t("z"))
+    End Sub
+
+    <Fact>
+    Public Sub GrafoVaciadoSeLlenaDeNuevo()
+        Dim g As New EstructurasDatos.Grafo(2)
+        g.addNodo("A")
+        g.addNodo("B")
+        g.addArista("A", "B")
+        Assert.True(g.EsConexo())
+        g.clear()
+        Assert.False(g.EsConexo())
+        g.addNodo("C")
+        g.addNodo("D")
+        Assert.False(g.EsConexo())
+        g.addArista("C", "D")
+        Assert.True(g.EsConexo())
     End Sub
 End Class

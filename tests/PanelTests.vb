@@ -53,6 +53,10 @@ Public Class PanelTests
         Dim coordenada As redelectricaDataSet.NUDOSCOORDENADASRow = ds.NUDOSCOORDENADAS.Single(Function(c) c.IDNUDO = "N4")
         Assert.Equal({500, 300}, {coordenada.COORDENADAX, coordenada.COORDENADAY})
         Assert.Equal(4, ds.NUDOSCOORDENADAS.Count)
+        ' A load placed on N3 is filed under N3 in the tree.
+        Responder("btnAceptar", "IDCARGATextBox", "C4")
+        Clic("carga", 200, 250)
+        Assert.Equal("C4(N3)", VentanasTests.Principal.RedTreeView1.Nodes("Cargas").Nodes("C4").Text)
     End Sub
 
     <Fact>

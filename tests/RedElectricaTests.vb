@@ -155,6 +155,37 @@ Public Class RedElectricaTests
         Return filas.ToArray()
     End Function
 
+    ''' <summary>
+    ''' A second load and a second shunt on N3, a second generator on N2 with its own setpoint, and
+    ''' a second L12.
+    ''' </summary>
+    Friend Shared Sub AnadirElementosRepetidos()
+        miRed.addcarga("C4", "N3", 10, 5)
+        miRed.addshunt("S4", "N3", 0, 0.02)
+        miRed.addGenerador("G4", "N2", True, 1.03, 20, 0, 100, 0, 50, -50)
+        miRed.addLinea("L12b", "N1", "N2", 0.02, 0.06, 0, 0.06)
+    End Sub
+
+    ''' <summary>Both export formats, read back: each bus one load, each parallel line kept.</summary>
+    <Fact>
+    Public Sub ExportarCuentaCadaElementoUnaVez()
+        For Each formato As String In {"cf", "xls"}
+            NuevaRed()
+            AnadirElementosRepetidos()
+            Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "repetidos." & formato)
+            If formato = "cf" Then
+                miRed.ExportToText(archivo)
+                miRed.importarDeText(archivo)
+            Else
+                miRed.exportarAExcelSellatia(archivo)
+                miRed.importarDeExcelSellatia(archivo)
+            End If
+            Dim filas() As String = Contenido()
+            Assert.Contains("N3 carga 110 45", filas)
+            Assert.Equal(2, filas.Count(Function(f) f = "N1-N2 L 0,02 0,06 0,06"))
+        Next
+    End Sub
+
     <Fact>
     Public Sub ImportarExportarEImportarFormatoIEEE()
         miRed.importarDeText("datos/tres.cf")

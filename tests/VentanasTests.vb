@@ -18,6 +18,22 @@ Public Class VentanasTests
         Principal.archivo = miRed.Archivo
     End Sub
 
+    ''' <summary>Runs accion, answering each message box it shows with OK; returns how many it showed.</summary>
+    Friend Shared Function Avisos(ByVal accion As Action) As Integer
+        Dim n As Integer = 0
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   For Each aviso As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+                                       aviso.Close()
+                                       n += 1
+                                   Next
+                               End Sub
+        reloj.Start()
+        accion()
+        reloj.Stop()
+        Return n
+    End Function
+
     Private Shared Function Filas(ByVal lista As FrmListado) As DataGridViewRow()
         lista.Show()
         Return lista.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(f) Not f.IsNewRow).ToArray()
@@ -35,7 +51,7 @@ Public Class VentanasTests
         Assert.Equal(100, CDbl(Filas(New ListCargas).Single().Cells("Pd").Value), 6)
         Assert.Equal(1, Filas(New ListShunts).Length)
         Assert.Equal(3, Filas(New ListRamas).Length)
-        Assert.Equal(2, Filas(New ListTransformadores).Length)
+        Assert.Equal("T23", Filas(New ListTransformadores).Single().Cells("IDTRAFO").Value)
         Assert.Equal(2, Filas(New frmListadoDatosLineas).Length)
     End Sub
 
@@ -49,6 +65,12 @@ Public Class VentanasTests
         Assert.Equal({"N1", "N2", "N3"}, ventana.RedTreeView1.Nodes("Nudos").Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
         Assert.Equal("L13(N1,N3)", ventana.RedTreeView1.Nodes("Lineas").Nodes("L13").Text)
         Assert.Equal("C3(N3)", ventana.RedTreeView1.Nodes("Cargas").Nodes("C3").Text)
+        ' A load with no bus stops one rebuild, not the next.
+        miRed.addcarga("C9", Nothing, 0, 0)
+        Assert.ThrowsAny(Of Exception)(Sub() ventana.RedTreeView1.Archivo = miRed.Archivo)
+        miRed.deleteCarga("C9")
+        ventana.RedTreeView1.Archivo = miRed.Archivo
+        Assert.Equal(3, ventana.RedTreeView1.Nodes("Nudos").Nodes.Count)
     End Sub
 
     ''' <summary>A record added as the navigator's add button and the user's typing do, then Aceptar.</summary>
@@ -111,6 +133,45 @@ Public Class VentanasTests
         Assert.Equal({"N2", "N3", "N4"}, ds.NUDOS.Select(Function(r) r.IDNUDO).OrderBy(Function(i) i))
         Assert.Equal(132, ds.NUDOS.FindByIDNUDO("N4").TENSIONNOMINAL)
         Assert.Equal(1.01, ds.NUDOS.FindByIDNUDO("N4").TENSIONMODULO)
+    End Sub
+
+    ''' <summary>
+    ''' An empty reactance is refused with a message, and a deletion the study file cannot take
+    ''' (the file gone) leaves the record in the file and in the dialog, and the bus in the tree.
+    ''' </summary>
+    <Fact>
+    Public Sub ReactanciaVaciaYBorradoFallidoAvisanSinPerderNada()
+        AbrirRedResuelta()
+        ' Lists left open by other tests would read the file again behind each message.
+        For Each lista As FrmListado In Application.OpenForms.OfType(Of FrmListado)().ToArray()
+            lista.Close()
+        Next
+        Dim l As New FrmLINEAS
+        Dim t As New FrmTRANSFORMADORES
+        Assert.Equal(1, Avisos(Sub() Anadir(l, l.LINEASBindingSource, l.IDLINEATextBox, "L23", l.IDNUDO1TextBox, "N2", l.IDNUDO2TextBox, "N3", l.XLINEATextBox, "")))
+        Assert.Equal(1, Avisos(Sub() Anadir(t, t.TRANSFORMADORESBindingSource, t.IDTRAFOTextBox, "T13", t.IDNUDO1TextBox, "N1", t.IDNUDO2TextBox, "N3", t.XTRAFOTextBox, "")))
+        Dim c As New FrmCargas
+        Dim s As New frmSHUNTS
+        Dim n As New frmNUDOS
+        For Each dialogo As Form In New Form() {c, s, n}
+            dialogo.Show()
+        Next
+        Dim archivo As String = miRed.Archivo
+        IO.File.Move(archivo, archivo & ".fuera")
+        Try
+            Assert.Equal(3, Avisos(Sub()
+                                       c.btnBorrar.PerformClick()
+                                       s.btnBorrar.PerformClick()
+                                       n.NUDOSBindingSource.Position = n.NUDOSBindingSource.Find("IDNUDO", "N3")
+                                       n.btnBorrar.PerformClick()
+                                   End Sub))
+        Finally
+            IO.File.Move(archivo & ".fuera", archivo)
+        End Try
+        Assert.Equal({"C3", "S3", "N3"}, {c.RedelectricaDataSet.CARGAS(0).IDCARGA, s.RedelectricaDataSet.SHUNTS(0).IDSHUNT, n.IDNUDOTextBox.Text})
+        Dim ds As redelectricaDataSet = RedElectricaTests.Leer()
+        Assert.Equal({1, 1, 3, 2, 1}, {ds.CARGAS.Count, ds.SHUNTS.Count, ds.NUDOS.Count, ds.LINEAS.Count, ds.TRANSFORMADORES.Count})
+        Assert.Equal(3, Principal.RedTreeView1.Nodes("Nudos").Nodes.Count)
     End Sub
 
     <Fact>
@@ -183,9 +244,16 @@ Public Class VentanasTests
         AbrirRedResuelta()
         Dim parametros As FrmParametros = Global.AnalisisFlujoCargas.My.MyProject.Forms.FrmParametros
         parametros.Show()
-        ' Typed as a user does, with a period.
+        Dim pulsaciones, validaciones As Integer
+        AddHandler parametros.TOLERANCIATextBox.KeyPress, Sub() pulsaciones += 1
+        AddHandler parametros.TOLERANCIATextBox.Validating, Sub() validaciones += 1
+        ' Typed as a user does, with a period; the letter and the symbols are refused.
         parametros.TOLERANCIATextBox.SelectAll()
-        Teclear(parametros.TOLERANCIATextBox, "0.001")
+        Teclear(parametros.TOLERANCIATextBox, "0.0A/+01")
+        Assert.Equal("0,001", parametros.TOLERANCIATextBox.Text)
+        Assert.Equal(8, pulsaciones)
+        GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(parametros.TOLERANCIATextBox, {New System.ComponentModel.CancelEventArgs})
+        Assert.Equal(1, validaciones)
         parametros.MAXITERACIONESTextBox.SelectAll()
         Teclear(parametros.MAXITERACIONESTextBox, "20")
         parametros.btnAceptar.PerformClick()
@@ -193,6 +261,29 @@ Public Class VentanasTests
         Dim fila As redelectricaDataSet.PARAMETROSFCRow = RedElectricaTests.Leer().PARAMETROSFC(0)
         Assert.Equal(0.001, fila.TOLERANCIA)
         Assert.Equal(20, fila.MAXITERACIONES)
+    End Sub
+
+    ''' <summary>
+    ''' A bus with two loads and two generators, two equal parallel lines, and more buses than the
+    ''' report's first 40 rows hold.
+    ''' </summary>
+    <Fact>
+    Public Sub ListaEInformeCuentanCadaElementoUnaVez()
+        RedElectricaTests.NuevaRed()
+        RedElectricaTests.AnadirElementosRepetidos()
+        RedElectricaTests.Resolver()
+        Principal.archivo = miRed.Archivo
+        For i As Integer = 10 To 49
+            miRed.addNudo("N" & i, 0, 1, 0, 20)
+        Next
+        Dim n3 As DataGridViewRow = Filas(New ListNudos).Single(Function(f) f.Cells("IDNUDO").Value = "N3")
+        Assert.Equal(110, CDbl(n3.Cells("PD").Value), 6)
+        Dim informe As New listInforme
+        Assert.Equal(0, Avisos(AddressOf informe.Show))
+        Dim celdas As String() = informe.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(f) String.Join("|", f.Cells(0).Value, f.Cells(1).Value, f.Cells(7).Value)).ToArray()
+        Assert.Contains("N3|PQ|110", celdas)
+        Assert.Contains("N49|PQ|", celdas)
+        Assert.Equal(2, celdas.Count(Function(f) f.StartsWith("N1|N2|")))
     End Sub
 
     <Fact>

@@ -217,9 +217,9 @@ Public Class FlujoDeCargas
                         .Pg = .Pg + P
                         .Qg = .Qg + Q
                         ' Each conversion to PV adds one to nPV, which shrinks necuaciones and the
-                        ' Q residual vector.
+                        ' Q residual vector; a second generator on a PV bus converts nothing.
+                        If .tipoNudo <> TIPONUDO.PV Then nPV = nPV + 1
                         .tipoNudo = TIPONUDO.PV
-                        nPV = nPV + 1
                         .U.modulo = Vprog
                 End Select
                 .Uprog = Vprog
@@ -338,7 +338,7 @@ Public Class FlujoDeCargas
                 If Me.Y(i, j).modulo <> 0 And i <> j Then cuenta = False
                 j = j + 1
             End While
-            If cuenta = True Then
+            If cuenta = True And Me(i).tipoNudo <> TIPONUDO.DESCONECTADO Then
                 If Me(i).tipoNudo = TIPONUDO.PV Then
                     ' A disconnected PV bus must leave nPV, or the equation count would subtract
                     ' it twice.
@@ -437,8 +437,8 @@ Public Class FlujoDeCargas
     ''' </summary>
     Private Function limiteEstabilidadEstatica() As Boolean
         Dim i, j As Integer
-        For i = 1 To nnudos - 1 - ndesconectados
-            For j = i To nnudos - 1 - ndesconectados
+        For i = 1 To nnudos - 1
+            For j = i To nnudos - 1
                 'Debemos usar el valor absoluto del delta
                 If Y(i, j).modulo <> 0 AndAlso Math.Abs(delta(i, j)) > deltaMax Then
                     Return False
@@ -463,11 +463,11 @@ Public Class FlujoDeCargas
         Return maxError
     End Function
     ''' <summary>
-    ''' The returned measure is built from the dQ entries.
+    ''' The returned measure is the largest of the dP and dQ entries.
     ''' </summary>
     Private Function maxErrorNRD(ByVal dP As IVector(Of Double), ByVal dQ As IVector(Of Double))
         Dim i As Integer
-        Dim maxdQ As Double = 0
+        Dim maxdQ As Double = MaxErrorNR(dP)
         For i = 0 To nnudos - 2 - nPV - ndesconectados
             'el ultimo nudo está conectado con el slack por lo tanto siempre es mayor
             If Math.Abs(dQ(i)) > maxdQ Then
@@ -529,9 +529,9 @@ Public Class FlujoDeCargas
         Dim dP As IVector(Of Double)
         Dim dQ As IVector(Of Double)
         Dim MaxErrorAbsoluto As Double = 100
+        ChequearNudosDesconectados()
         'Si solo queda un nudo no vale la pena continuar
         If ChequearNudoUnico() Then Return True
-        ChequearNudosDesconectados()
         'Comprobamos datos
         comprobarSlack()
         'Algoritmo de resolucion
@@ -622,7 +622,7 @@ Public Class FlujoDeCargas
         Dim i As Integer
         Dim j As Integer = 0
         ' j advances only on buses that have a P row, keeping dx aligned with ResiduoP.
-        For i = 0 To nnudos - 1 - ndesconectados
+        For i = 0 To nnudos - 1
             miNudo = Me(i)
             If Not miNudo.tipoNudo = TIPONUDO.OSCILANTE And _
             Not miNudo.tipoNudo = TIPONUDO.DESCONECTADO Then
@@ -635,7 +635,7 @@ Public Class FlujoDeCargas
         Dim miNudo As New Nudo
         Dim i As Integer
         Dim j As Integer = 0
-        For i = 0 To nnudos - 1 - ndesconectados
+        For i = 0 To nnudos - 1
             If nudo(i).tipoNudo < TIPONUDO.OSCILANTE Then
                 miNudo = Me(i)
                 ' Only PQ-like buses carry a magnitude unknown; PV buses keep U and recompute Qg
@@ -1015,6 +1015,7 @@ Public Class FlujoDeCargas
     Public Sub clear()
         nudos.Clear()
         hsNudos.Clear()
+        Ybus = New MatrizCompacta(Of Complejo)(Ybus.filas, Ybus.columnas)
         nnudos = 0
         nPV = 0
         ndesconectados = 0

@@ -177,10 +177,7 @@ Public Class Nudo
 
 
     Public Function Compare(ByVal n1 As Nudo, ByVal n2 As Nudo) As Integer Implements System.Collections.Generic.IComparer(Of Nudo).Compare
-        If n1.tipoNudo = n2.tipoNudo Then
-            Return -1
-        Else : Return 0
-        End If
+        Return n1.tipoNudo.CompareTo(n2.tipoNudo)
 
     End Function
     ''' <summary>

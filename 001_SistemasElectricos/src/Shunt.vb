@@ -24,7 +24,7 @@ Public Class Shunt
     End Function
 
     Public Function S() As Complejos.Complejo
-        Return bus.U * bus.U * y
+        Return bus.U.modulo ^ 2 * y
     End Function
 
     ''' <summary>

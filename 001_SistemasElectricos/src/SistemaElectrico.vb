@@ -214,6 +214,7 @@ Public Class SistemaElectrico
                 Return False
             End If
         Next
+        Return True
     End Function
 
     Public Function tieneIslas() As Boolean

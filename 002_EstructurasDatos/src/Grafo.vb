@@ -83,9 +83,10 @@ Public Class Grafo
     ''' <param name="nombre">Nombre del nodo que se produce.</param>
     Public Sub addNodo(ByVal nombre As String)
         If nnodos = tamano Then Throw New Exception("Imposible añadir más nodos al grafo")
-        Nodos.Add(New nodo(nombre))
         ' The node's position is the count before incrementing, which matches its index in Nodos.
+        ' A repeated name throws here, before Nodos grows.
         hsNodos.Add(nombre, nnodos)
+        Nodos.Add(New nodo(nombre))
         nnodos += 1
     End Sub
 
@@ -187,6 +188,7 @@ Public Class Grafo
     Public Sub clear()
         hsNodos.Clear()
         Nodos.Clear()
-        tamano = 0
+        nnodos = 0
+        Aristas = New Matrices.MatrizCompacta(Of Boolean)(tamano, tamano)
     End Sub
 End Class

@@ -53,14 +53,15 @@ Public Class TablaDatos(Of T)
 
     Default Public Property item(ByVal key As String) As T
         Get
-            Return CType(datos(CType(tablaHash(key), Integer)), T)
+            Return CType(datos(getIndex(key)), T)
         End Get
         Set(ByVal Value As T)
-            datos(CType(tablaHash(key), Integer)) = Value
+            datos(getIndex(key)) = Value
         End Set
     End Property
 
     Public Function getIndex(ByVal id As String) As Integer
+        If Not tablaHash.ContainsKey(id) Then Throw New KeyNotFoundException("No existe la clave " & id & " en la tabla")
         Return CType(tablaHash(id), Integer)
     End Function
 
@@ -89,6 +90,7 @@ Public Class TablaDatos(Of T)
     End Function
 
     Public Function Remove(ByVal key As String) As Boolean
+        If Not tablaHash.ContainsKey(key) Then Return False
         Dim indice As Integer = CType(tablaHash(key), Integer)
         datos.RemoveAt(indice)
         tablaHash.Remove(key)
@@ -97,6 +99,7 @@ Public Class TablaDatos(Of T)
     End Function
     Public Function Remove(ByVal item As T) As Boolean
         Dim i As Integer = datos.IndexOf(item)
+        If i < 0 Then Return False
         Return Remove(i)
     End Function
 

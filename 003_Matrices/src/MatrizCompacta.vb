@@ -135,13 +135,15 @@ Public Class MatrizCompacta(Of T As New)
     End Function
 
     ''' <summary>
-    ''' Each value is followed by two spaces and each row by a newline.
+    ''' Each value, written in formato where its type takes a format, is followed by two spaces and
+    ''' each row by a newline.
     ''' </summary>
     Public Overloads Function toString(Optional ByVal formato As String = "0.0000000")
         Dim res As String = ""
         For i As Integer = 0 To nfilas - 1
             For j As Integer = 0 To ncolumnas - 1
-                res = res & Me(i, j).toString() & "  "
+                Dim valor As Object = Me(i, j)
+                res = res & If(TypeOf valor Is IFormattable, CType(valor, IFormattable).ToString(formato, Nothing), valor.ToString()) & "  "
             Next
             res = res & vbNewLine
         Next

@@ -81,13 +81,13 @@ Public Class Sistema
 
     ''' <summary>
     ''' Reads only the diagonal and upper part of A and overwrites b from the bottom up. Continuing
-    ''' the example: x1 = 1/1 = 1, x0 = (3 - 1)/2 = 1.
+    ''' the example: x1 = 1/1 = 1, x0 = (3 - 1)/2 = 1. A system of no equations is left as is.
     ''' </summary>
     Public Sub SubstitucionRegresiva()
 
         Dim i As Integer, j As Integer
 
-        b(necuaciones - 1) = b(necuaciones - 1) / A(necuaciones - 1, necuaciones - 1)
+        If necuaciones > 0 Then b(necuaciones - 1) = b(necuaciones - 1) / A(necuaciones - 1, necuaciones - 1)
 
         For i = necuaciones - 2 To 0 Step -1
             Dim sumatorio As Double = 0

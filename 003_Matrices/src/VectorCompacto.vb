@@ -70,7 +70,9 @@ Public Class VectorCompacto(Of T As New)
         For i As Long = 0 To Ctamano - 1
             res = res & Me.elemento(i).toString() & " , "
         Next
-        ' Drops the final ", ". Example: [1,2] gives "1 , 2 , " and then "1 , 2 ".
+        ' Drops the final ", ". Example: [1,2] gives "1 , 2 , " and then "1 , 2 ". An empty vector
+        ' gives "".
+        If res.Length = 0 Then Return res
         Return res.Remove(res.Length - 2, 2)
     End Function
 End Class

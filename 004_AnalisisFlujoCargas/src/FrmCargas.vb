@@ -60,10 +60,17 @@ Public Class FrmCargas
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
         If Me.CARGASBindingSource.Position <> -1 Then ' 'Sólo borrar, si hay algo para borrar
+            Dim fila As DataRow = CType(Me.CARGASBindingSource.Current, DataRowView).Row
             Me.CARGASBindingSource.RemoveCurrent()
-            ' The deletion is written to the database at once; Cancel cannot undo it.
-            Me.CARGASTableAdapter.Update(RedelectricaDataSet.CARGAS)
-            DialogResult = DialogResult.OK
+            ' The deletion is written to the database at once; Cancel cannot undo it. A deletion
+            ' the database refuses brings the row back.
+            Try
+                Me.CARGASTableAdapter.Update(RedelectricaDataSet.CARGAS)
+                DialogResult = DialogResult.OK
+            Catch ex As Exception
+                fila.RejectChanges()
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 

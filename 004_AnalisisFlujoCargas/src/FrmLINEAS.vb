@@ -48,7 +48,8 @@ Public Class FrmLINEAS
             Me.IDLINEATextBox.SelectAll()
             Return False
         End If
-        If Me.XLINEATextBox.Text = 0 Then
+        ' An empty or unreadable box counts as 0.
+        If Nz(Me.XLINEATextBox.Text) = 0 Then
             MsgBox("La inductancia de linea no puede ser 0")
             Me.XLINEATextBox.Focus()
             Me.XLINEATextBox.SelectAll()
@@ -86,10 +87,17 @@ Public Class FrmLINEAS
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
-        ' The deletion is written to the database at once, with no confirmation.
+        ' The deletion is written to the database at once, with no confirmation. A deletion the
+        ' database refuses brings the row back.
+        Dim fila As DataRow = CType(LINEASBindingSource.Current, DataRowView).Row
         LINEASBindingSource.RemoveCurrent()
-        LINEASTableAdapter.Update(RedelectricaDataSet.LINEAS)
-        Me.DialogResult = Windows.Forms.DialogResult.OK
+        Try
+            LINEASTableAdapter.Update(RedelectricaDataSet.LINEAS)
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            fila.RejectChanges()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub IDNUDO1ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -4,7 +4,7 @@ Public Class ListTransformadores
   Private Sub frmTransformadoresList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     ' Losses are absolute sums of both end flows, e.g. P1 = 10 and P2 = -9.7 give 0.3.
-    Me.DataSource = "SELECT LINEAS.IDLINEA, LINEAS.IDNUDO1, LINEAS.IDNUDO2, LINEAS.PNUDO1, LINEAS.PNUDO2, LINEAS.QNUDO1, LINEAS.QNUDO2, Abs(pnudo1+pnudo2) AS Ploss, Abs(qnudo1+qnudo2) AS Qloss, CONEXION FROM LINEAS ;"
+    Me.DataSource = "SELECT TRANSFORMADORES.IDTRAFO, TRANSFORMADORES.IDNUDO1, TRANSFORMADORES.IDNUDO2, TRANSFORMADORES.PNUDO1, TRANSFORMADORES.PNUDO2, TRANSFORMADORES.QNUDO1, TRANSFORMADORES.QNUDO2, Abs(pnudo1+pnudo2) AS Ploss, Abs(qnudo1+qnudo2) AS Qloss, CONEXION FROM TRANSFORMADORES ;"
     requery()
 
   End Sub

@@ -215,10 +215,10 @@ Public Class MAIN
                 .Title = "Guardar Caso de estudio"
             End With
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' Saving copies the current database file. CopyFile without overwrite throws if
-                ' the target exists, which ends in the error box. Afterwards the copy becomes the
-                ' active case, so later edits go to it.
-                My.Computer.FileSystem.CopyFile(miRed.Archivo, SaveFileDialog1.FileName)
+                ' Saving copies the current database file, replacing the target that the dialog
+                ' has asked to overwrite. Afterwards the copy becomes the active case, so later
+                ' edits go to it.
+                My.Computer.FileSystem.CopyFile(miRed.Archivo, SaveFileDialog1.FileName, True)
                 archivo = SaveFileDialog1.FileName
                 actualizar()
             End If
@@ -375,12 +375,11 @@ Public Class MAIN
         Dim sis As SistemaElectrico
         miRed.CargarSistema(sis)
         ' Islands are checked first. validar runs only on a connected network, and the success
-        ' message follows it regardless of what validar returns.
+        ' message follows only when it finds no line between different voltages.
         If sis.tieneIslas Then
             MsgBox("El sistema está dividido en varias islas o hay nudos aislados")
             buen = False
-        Else
-            sis.validar()
+        ElseIf sis.validar() Then
             MsgBox("La topología de la red es correcta")
         End If
 

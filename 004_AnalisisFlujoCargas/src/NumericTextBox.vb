@@ -28,8 +28,9 @@ Partial Public Class NumericTextBox
         Text = Math.Round(CDbl(Text), misdecimales)
     End Sub
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Keys matched by no branch keep their default handling.
-        If e.KeyChar >= "a" And e.KeyChar <= "z" And e.KeyChar <> "," And e.KeyChar <> "." Then
+        ' Only digits, the separators, the minus sign and control keys such as Backspace reach the
+        ' box. Keys matched by no branch keep their default handling.
+        If Not (Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = "-" Or e.KeyChar = "," Or e.KeyChar = ".") Then
             e.Handled = True
         ElseIf e.KeyChar > "0" And e.KeyChar < "9" Then
             e.Handled = False
@@ -43,6 +44,7 @@ Partial Public Class NumericTextBox
                 e.Handled = True
             End If
         End If
+        MyBase.OnKeyPress(e)
     End Sub
 
     Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
@@ -53,5 +55,6 @@ Partial Public Class NumericTextBox
                 Update()
             End If
         End If
+        MyBase.OnValidating(e)
     End Sub
 End Class

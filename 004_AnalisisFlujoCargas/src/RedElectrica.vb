@@ -201,6 +201,7 @@ Public Class RedElectrica
         "GENERADORES.IDNUDO SET GENERADORES.Pg = 0 WHERE (((NUDOS.TIPONUDO)=3))"
 
         Cmd.ExecuteNonQuery()
+        Conexion.Close()
         'Luego simplemente ejecutamos el reset en cada tabla
         NudosTableAdapter.reset()
         GeneradoresTableAdapter.resetPV()
@@ -524,12 +525,12 @@ Public Class RedElectrica
 
         'Abrimos aplicacion Excel
         objExcel = CreateObject("Excel.Application")
-        objLibroTrabajo = objExcel.Workbooks.Open(strArchivo)
-
-        'Nos referimos a hojas de Excel
-        objHoja = objLibroTrabajo.Worksheets(1)
-
         Try
+            objLibroTrabajo = objExcel.Workbooks.Open(strArchivo)
+
+            'Nos referimos a hojas de Excel
+            objHoja = objLibroTrabajo.Worksheets(1)
+
             'Creamos la Base de Datos
             If Dir("c:\flujocargas\temp.mdb") <> "" Then Kill("c:\flujocargas\temp.mdb")
             CrearArchivo("c:\flujocargas\temp.mdb")
@@ -632,8 +633,9 @@ Public Class RedElectrica
             ' Callers receive a new Exception that carries only the original message.
             Throw New Exception(e.Message)
         Finally
-            ' Runs on failure too, so the workbook is closed and Excel quits.
-            objLibroTrabajo.Close()
+            ' Runs on failure too, so the workbook is closed and Excel quits, also when the workbook
+            ' could not be opened.
+            If objLibroTrabajo IsNot Nothing Then objLibroTrabajo.Close()
             objExcel.Quit()
 
         End Try
@@ -837,14 +839,17 @@ Public Class RedElectrica
             Dim y As Integer = 1
 
             ' Sums are divided by the base to return to per unit, for example 50 / 100 = 0.5,
-            ' which undoes the import's multiplication.
+            ' which undoes the import's multiplication. Each element table is summed per bus
+            ' before the join, so two loads on a bus do not count its generators twice.
             Dim miSQL As String = "SELECT NUDOS.NUMERO, NUDOS.IDNUDO, NUDOS.TENSIONNOMINAL, " & _
                             "NUDOS.TIPONUDO AS TIPONUDO, SUM(GENERADORES.PG)/" & sbase & " AS PG, SUM(GENERADORES.QG)/" & sbase & " AS QG, " & _
                             "SUM(CARGAS.PCARGA)/" & sbase & " AS PD, SUM(CARGAS.QCARGA)/" & sbase & " AS QD, SUM(SHUNTS.B) AS B," & _
                             "NUDOS.TENSIONMODULO AS TENSION,NUDOS.TENSIONARGUMENTO AS ANGULO, " & _
                             "SUM(GENERADORES.QMAX)/" & sbase & " AS QMAX, SUM(GENERADORES.QMIN)/" & sbase & " AS QMIN " & _
-                             "FROM ((NUDOS LEFT JOIN GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) " & _
-                             "LEFT JOIN CARGAS ON NUDOS.IDNUDO = CARGAS.IDNUDO) LEFT JOIN SHUNTS ON " & _
+                             "FROM ((NUDOS LEFT JOIN (SELECT IDNUDO, SUM(PG) AS PG, SUM(QG) AS QG, SUM(QMAX) AS QMAX, SUM(QMIN) AS QMIN " & _
+                             "FROM GENERADORES GROUP BY IDNUDO) AS GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) " & _
+                             "LEFT JOIN (SELECT IDNUDO, SUM(PCARGA) AS PCARGA, SUM(QCARGA) AS QCARGA FROM CARGAS GROUP BY IDNUDO) AS CARGAS " & _
+                             "ON NUDOS.IDNUDO = CARGAS.IDNUDO) LEFT JOIN (SELECT IDNUDO, SUM(B) AS B FROM SHUNTS GROUP BY IDNUDO) AS SHUNTS ON " & _
                              "NUDOS.IDNUDO = SHUNTS.IDNUDO GROUP BY NUMERO,NUDOS.IDNUDO,TIPONUDO,TENSIONMODULO,TENSIONARGUMENTO,TENSIONNOMINAL "
 
             midataset.Clear()
@@ -890,13 +895,12 @@ Public Class RedElectrica
 
             fila += 2
 
-            ' The INNER JOINs keep only branches whose two end buses exist. UNION without ALL
-            ' merges identical rows, so two parallel branches with the same ends and values come
-            ' out as one.
+            ' The INNER JOINs keep only branches whose two end buses exist. UNION ALL keeps two
+            ' parallel branches with the same ends and values as two rows.
             sql = "SELECT LINEAS.IDNUDO1, LINEAS.IDNUDO2, 'L' AS TIPO, 1 AS CIRCUITOS, LINEAS.RLINEA AS R, " & _
              "LINEAS.XLINEA AS X, LINEAS.BLINEA AS B, 1 AS T FROM (LINEAS INNER JOIN NUDOS ON LINEAS.IDNUDO1 = NUDOS.IDNUDO) " & _
              "INNER JOIN NUDOS AS NUDOS_1 ON LINEAS.IDNUDO2 = NUDOS_1.IDNUDO " & _
-             "UNION SELECT IDNUDO1, IDNUDO2, 'T' AS TIPO,1 AS CIRCUITOS, TRANSFORMADORES.RTRAFO AS R, TRANSFORMADORES.XTRAFO AS X, " & _
+             "UNION ALL SELECT IDNUDO1, IDNUDO2, 'T' AS TIPO,1 AS CIRCUITOS, TRANSFORMADORES.RTRAFO AS R, TRANSFORMADORES.XTRAFO AS X, " & _
              "0 AS B, TTRAFO AS T FROM (TRANSFORMADORES INNER JOIN NUDOS ON TRANSFORMADORES.IDNUDO1 = NUDOS.IDNUDO) " & _
              "INNER JOIN NUDOS AS NUDOS_1 ON TRANSFORMADORES.IDNUDO2 = NUDOS_1.IDNUDO "
 
@@ -985,17 +989,19 @@ Public Class RedElectrica
             cadena = "CALDAVEL - Caso MVA(BASE): ".PadRight(32) & midataset.Tables(0).Rows(0).Item("sbase")
             cadena = cadena & vbCrLf & "BUS DATA FOLLOWS" & vbCrLf
 
-            ' Ordered by NUMERO, so file bus numbers follow insertion order. Vprog is a grouping
-            ' column, so each bus must yield exactly one row; a second row for the same id makes
-            ' hashNudos.Add raise an exception.
+            ' Ordered by NUMERO, so file bus numbers follow insertion order. Each element table is
+            ' summed per bus before the join, so each bus yields exactly one row, and a bus whose
+            ' generators regulate to different voltages takes the highest.
             sql = "SELECT NUDOS.NUMERO, NUDOS.IDNUDO, 1 AS AREA, 1 AS ZONA,NUDOS.TIPONUDO, TENSIONMODULO AS TENSIONPU," & _
                 "TENSIONARGUMENTO, NUDOS.TENSIONNOMINAL, SUM(CARGAS.PCARGA) AS PD, " & _
                 "SUM(CARGAS.QCARGA) AS QD, SUM(GENERADORES.PG) AS PG, SUM(GENERADORES.QG) AS QG, " & _
                 "GENERADORES.VPROG, SUM(GENERADORES.QMAX) AS QMAX, SUM(GENERADORES.QMIN) AS QMIN, " & _
                 "SUM(SHUNTS.G) AS G, SUM(SHUNTS.B) AS B, 0 AS REMOTE " & _
-                "FROM ((NUDOS LEFT JOIN GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) " & _
-                "LEFT JOIN CARGAS ON NUDOS.IDNUDO = CARGAS.IDNUDO) " & _
-                "LEFT JOIN SHUNTS ON NUDOS.IDNUDO = SHUNTS.IDNUDO " & _
+                "FROM ((NUDOS LEFT JOIN (SELECT IDNUDO, SUM(PG) AS PG, SUM(QG) AS QG, MAX(VPROG) AS VPROG, SUM(QMAX) AS QMAX, " & _
+                "SUM(QMIN) AS QMIN FROM GENERADORES GROUP BY IDNUDO) AS GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) " & _
+                "LEFT JOIN (SELECT IDNUDO, SUM(PCARGA) AS PCARGA, SUM(QCARGA) AS QCARGA FROM CARGAS GROUP BY IDNUDO) AS CARGAS " & _
+                "ON NUDOS.IDNUDO = CARGAS.IDNUDO) " & _
+                "LEFT JOIN (SELECT IDNUDO, SUM(G) AS G, SUM(B) AS B FROM SHUNTS GROUP BY IDNUDO) AS SHUNTS ON NUDOS.IDNUDO = SHUNTS.IDNUDO " & _
                 "GROUP BY NUDOS.NUMERO, NUDOS.IDNUDO, 1, 1, " & _
                 "NUDOS.TIPONUDO, NUDOS.TENSIONMODULO, NUDOS.TENSIONARGUMENTO, NUDOS.TENSIONNOMINAL, GENERADORES.Vprog, 0 " & _
                 "ORDER BY NUDOS.NUMERO;"
@@ -1037,7 +1043,7 @@ Public Class RedElectrica
                 "0 AS MAXTAP, 0 AS TAPSTEP, 0 as stepsize, 0 AS MINLIMIT, 0 AS MAXLIMIT " & _
                   "FROM (LINEAS INNER JOIN NUDOS ON LINEAS.IDNUDO1 = NUDOS.IDNUDO) INNER JOIN NUDOS AS NUDOS_1 ON " & _
                   "LINEAS.IDNUDO2 = NUDOS_1.IDNUDO " & _
-                  "UNION SELECT NUDOS.idnudo AS IDNUDO1, NUDOS_1.idnudo AS IDNUDO2, 1 AS AREA, 1 AS ZONA, " & _
+                  "UNION ALL SELECT NUDOS.idnudo AS IDNUDO1, NUDOS_1.idnudo AS IDNUDO2, 1 AS AREA, 1 AS ZONA, " & _
                       "1 AS CIRCUITO, 0 AS TIPO, TRANSFORMADORES.RTRAFO AS R, TRANSFORMADORES.XTRAFO AS X, " & _
                       "0 AS B, TRANSFORMADORES.SN, 0 AS S2, 0 AS S3, 0 as CONTROLBUS, 0 AS SIDE, TTRAFO AS T, " & _
                       "TANGTRAFO AS TANG, 0 AS MINTAP, 0 AS MAXTAP, 0 AS TAPSTEP, 0 as stepsize, 0 AS " & _

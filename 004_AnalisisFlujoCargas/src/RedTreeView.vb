@@ -195,52 +195,57 @@ Public Class RedTreeView
         ' Open once for all six fills. The adapter leaves an already open connection open instead
         ' of opening and closing it for each query.
         cnn.Open()
-        da.SelectCommand.CommandText = "select idnudo from nudos"
-        da.Fill(ds, "NUDOS")
+        Try
+            da.SelectCommand.CommandText = "select idnudo from nudos"
+            da.Fill(ds, "NUDOS")
 
-        For Each row In ds.Tables("nudos").Rows
-            ' Column values pass as Object into String parameters, so a NULL id fails the
-            ' conversion.
-            Me.addNudo(row("IDNUDO"))
-        Next row
-
-
-        da.SelectCommand.CommandText = "select idgenerador,idnudo from generadores"
-        da.Fill(ds, "GENERADORES")
-        For Each row In ds.Tables("GENERADORES").Rows
-            Me.addGenerador(row("IDGENERADOR"), row("idnudo"))
-        Next row
+            For Each row In ds.Tables("nudos").Rows
+                ' Column values pass as Object into String parameters, so a NULL id fails the
+                ' conversion.
+                Me.addNudo(row("IDNUDO"))
+            Next row
 
 
-        da.SelectCommand.CommandText = "select IDCARGA,IDNUDO from CARGAS"
-        da.Fill(ds, "CARGAS")
-        For Each row In ds.Tables("cargas").Rows
-            Me.addcarga(row("IDCARGA"), row("idnudo"))
-        Next row
+            da.SelectCommand.CommandText = "select idgenerador,idnudo from generadores"
+            da.Fill(ds, "GENERADORES")
+            For Each row In ds.Tables("GENERADORES").Rows
+                Me.addGenerador(row("IDGENERADOR"), row("idnudo"))
+            Next row
 
 
-        da.SelectCommand.CommandText = "select IDSHUNT,IDNUDO from SHUNTS"
-        da.Fill(ds, "SHUNTS")
-        For Each row In ds.Tables("shunts").Rows
-            Me.addshunt(row("IDshunt"), row("idnudo"))
-        Next row
+            da.SelectCommand.CommandText = "select IDCARGA,IDNUDO from CARGAS"
+            da.Fill(ds, "CARGAS")
+            For Each row In ds.Tables("cargas").Rows
+                Me.addcarga(row("IDCARGA"), row("idnudo"))
+            Next row
 
-        da.SelectCommand.CommandText = "select IDLINEA,IDNUDO1,IDNUDO2 from lineas"
-        da.Fill(ds, "LINEAS")
-        For Each row In ds.Tables("lineas").Rows
-            Me.addlinea(row("IDlinea"), row("idnudo1"), row("idnudo2"))
-        Next row
 
-        da.SelectCommand.CommandText = "select IDTRAFO,IDNUDO1,IDNUDO2 from transformadoreS"
-        da.Fill(ds, "TRANSFORMADORES")
-        For Each row In ds.Tables("transformadores").Rows
-            Me.addTrafo(row("IDtrafo"), row("idnudo1"), row("idnudo2"))
-        Next row
+            da.SelectCommand.CommandText = "select IDSHUNT,IDNUDO from SHUNTS"
+            da.Fill(ds, "SHUNTS")
+            For Each row In ds.Tables("shunts").Rows
+                Me.addshunt(row("IDshunt"), row("idnudo"))
+            Next row
 
-        cnn.Close()
-        ' This empties the rows but keeps the tables, so the next call's Fill does not append onto
-        ' old rows and duplicate the tree.
-        ds.Clear()
+            da.SelectCommand.CommandText = "select IDLINEA,IDNUDO1,IDNUDO2 from lineas"
+            da.Fill(ds, "LINEAS")
+            For Each row In ds.Tables("lineas").Rows
+                Me.addlinea(row("IDlinea"), row("idnudo1"), row("idnudo2"))
+            Next row
+
+            da.SelectCommand.CommandText = "select IDTRAFO,IDNUDO1,IDNUDO2 from transformadoreS"
+            da.Fill(ds, "TRANSFORMADORES")
+            For Each row In ds.Tables("transformadores").Rows
+                Me.addTrafo(row("IDtrafo"), row("idnudo1"), row("idnudo2"))
+            Next row
+
+        Finally
+            ' Also when a fill or a row fails, so the next call can open the connection again and
+            ' starts from empty tables.
+            cnn.Close()
+            ' This empties the rows but keeps the tables, so the next call's Fill does not append onto
+            ' old rows and duplicate the tree.
+            ds.Clear()
+        End Try
         Me.ExpandAll()
     End Sub
 End Class

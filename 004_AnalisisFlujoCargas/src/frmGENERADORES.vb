@@ -78,9 +78,16 @@ Public Class frmGENERADORES
 
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
+        ' A deletion the database refuses brings the row back.
+        Dim fila As DataRow = CType(Me.GENERADORESBindingSource.Current, DataRowView).Row
         Me.GENERADORESBindingSource.RemoveCurrent()
-        Me.GENERADORESTableAdapter.Update(Me.RedelectricaDataSet.GENERADORES)
-        Me.DialogResult = Windows.Forms.DialogResult.OK
+        Try
+            Me.GENERADORESTableAdapter.Update(Me.RedelectricaDataSet.GENERADORES)
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            fila.RejectChanges()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub GENERADORESbindingsource_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles GENERADORESBindingSource.AddingNew

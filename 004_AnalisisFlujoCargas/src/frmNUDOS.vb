@@ -53,11 +53,14 @@ Public Class frmNUDOS
                     ' Cancel tells the caller nothing was written.
                     Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 End If
-            Catch
+            Catch ex As ConstraintException
                 Me.IDNUDOTextBox.Undo()
                 MsgBox("YA EXISTE NUDO CON ESE NOMBRE")
                 Me.IDNUDOTextBox.Focus()
                 Me.IDNUDOTextBox.SelectAll()
+                Me.DialogResult = Windows.Forms.DialogResult.None
+            Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.DialogResult = Windows.Forms.DialogResult.None
             End Try
         End If
@@ -83,12 +86,20 @@ Public Class frmNUDOS
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
-        ' The tree entry is removed by name before RemoveCurrent drops the row.
-        MAIN.RedTreeView1.deleteNudo(Me.IDNUDOTextBox.Text)
+        ' The name is read before RemoveCurrent drops the row; the tree entry goes once the
+        ' database has dropped it too. A deletion the database refuses brings the row back.
+        Dim id As String = Me.IDNUDOTextBox.Text
+        Dim fila As DataRow = CType(NUDOSBindingSource.Current, DataRowView).Row
         NUDOSBindingSource.RemoveCurrent()
         If Me.RedelectricaDataSet.HasChanges Then
-            Me.NUDOSTableAdapter.Update(Me.RedelectricaDataSet.NUDOS)
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Try
+                Me.NUDOSTableAdapter.Update(Me.RedelectricaDataSet.NUDOS)
+                MAIN.RedTreeView1.deleteNudo(id)
+                Me.DialogResult = Windows.Forms.DialogResult.OK
+            Catch ex As Exception
+                fila.RejectChanges()
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 

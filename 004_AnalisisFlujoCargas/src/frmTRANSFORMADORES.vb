@@ -22,7 +22,7 @@ Public Class FrmTRANSFORMADORES
 
         Me.TRANSFORMADORESTableAdapter.Fill(Me.RedelectricaDataSet.TRANSFORMADORES)
         Me.IDNUDO1TextBox.Enabled = False
-        Me.IDNUDO1TextBox.Enabled = False
+        Me.IDNUDO2TextBox.Enabled = False
         ActiveControl = IDTRAFOTextBox
 
         codigo = registroinicial
@@ -50,8 +50,9 @@ Public Class FrmTRANSFORMADORES
             Return False
         End If
 
-        ' X is compared numerically; zero reactance is rejected while zero resistance is allowed.
-        If Me.XTRAFOTextBox.Text = 0 Then
+        ' X is compared numerically; zero reactance is rejected while zero resistance is allowed. An
+        ' empty or unreadable box counts as 0.
+        If Nz(Me.XTRAFOTextBox.Text) = 0 Then
             MsgBox("La inductancia de linea no puede ser 0")
             Me.XTRAFOTextBox.Focus()
             Me.XTRAFOTextBox.SelectAll()
@@ -105,11 +106,17 @@ Public Class FrmTRANSFORMADORES
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click, BindingNavigatorDeleteItem.Click
+        Dim fila As DataRow = CType(Me.TRANSFORMADORESBindingSource.Current, DataRowView).Row
         Me.TRANSFORMADORESBindingSource.RemoveCurrent()
         ' A delete is written to the database at once, whether it comes from this button or the
-        ' navigator.
-        Me.TRANSFORMADORESTableAdapter.Update(Me.RedelectricaDataSet.TRANSFORMADORES)
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        ' navigator. A deletion the database refuses brings the row back.
+        Try
+            Me.TRANSFORMADORESTableAdapter.Update(Me.RedelectricaDataSet.TRANSFORMADORES)
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Catch ex As System.Exception
+            fila.RejectChanges()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 #End Region
 

@@ -14,8 +14,8 @@ Public Class listInforme
 
 
   ''' <summary>
-  ''' The grid has 11 columns, the width of the node query, and a fixed 40 rows. The parameter
-  ''' block, both header rows and every node and branch row must fit in those rows.
+  ''' The grid has 11 columns, the width of the node query, and 40 rows for the parameter block
+  ''' and the headers, plus one row for each node and each branch.
   ''' </summary>
   Public Sub requery()
     Dim query As String = "SELECT * FROM NUDOS"
@@ -63,10 +63,11 @@ Public Class listInforme
       i += 1
       Dim n As Integer
       n = 1
-      query = "SELECT NUDOS.IDNUDO as Id ,NUDOS.TIPONUDO AS TIPO, NUDOS.TENSIONNOMINAL AS Un, NUDOS.TENSIONMODULO AS Umod, NUDOS.TENSIONARGUMENTO AS Uang, SUM(GENERADORES.PG) AS Pg, SUM(GENERADORES.QG) AS Qg, SUM(CARGAS.PCARGA) AS Pd, SUM(CARGAS.QCARGA) AS Qd, SUM(SHUNTS.PS) AS Ps, SUM(SHUNTS.QS) AS Qs FROM ((NUDOS LEFT JOIN GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) LEFT JOIN CARGAS ON NUDOS.IDNUDO = CARGAS.IDNUDO) LEFT JOIN SHUNTS ON NUDOS.IDNUDO = SHUNTS.IDNUDO GROUP BY NUMERO,NUDOS.IDNUDO,TIPONUDO,TENSIONMODULO,TENSIONARGUMENTO,TENSIONNOMINAL "
+      query = "SELECT NUDOS.IDNUDO as Id ,NUDOS.TIPONUDO AS TIPO, NUDOS.TENSIONNOMINAL AS Un, NUDOS.TENSIONMODULO AS Umod, NUDOS.TENSIONARGUMENTO AS Uang, SUM(GENERADORES.PG) AS Pg, SUM(GENERADORES.QG) AS Qg, SUM(CARGAS.PCARGA) AS Pd, SUM(CARGAS.QCARGA) AS Qd, SUM(SHUNTS.PS) AS Ps, SUM(SHUNTS.QS) AS Qs FROM ((NUDOS LEFT JOIN (SELECT IDNUDO, SUM(PG) AS PG, SUM(QG) AS QG FROM GENERADORES GROUP BY IDNUDO) AS GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO) LEFT JOIN (SELECT IDNUDO, SUM(PCARGA) AS PCARGA, SUM(QCARGA) AS QCARGA FROM CARGAS GROUP BY IDNUDO) AS CARGAS ON NUDOS.IDNUDO = CARGAS.IDNUDO) LEFT JOIN (SELECT IDNUDO, SUM(PS) AS PS, SUM(QS) AS QS FROM SHUNTS GROUP BY IDNUDO) AS SHUNTS ON NUDOS.IDNUDO = SHUNTS.IDNUDO GROUP BY NUMERO,NUDOS.IDNUDO,TIPONUDO,TENSIONMODULO,TENSIONARGUMENTO,TENSIONNOMINAL "
       dse.Clear()
       odda.SelectCommand.CommandText = query
       odda.Fill(dse, "nudos")
+      DataGridView1.RowCount += dse.Tables("nudos").Rows.Count
       For j = 0 To dse.Tables("nudos").Columns.Count - 1
         DataGridView1.Rows(i).Cells(j).Value = dse.Tables("nudos").Columns(j).ColumnName
       Next
@@ -97,11 +98,13 @@ Public Class listInforme
       Next fila
       i += 2
       ' PLOSS and QLOSS add the flows measured at both ends, e.g. P12 = 10.0 and P21 = -9.8 give
-      ' 0.2. The inner joins leave out branches whose end nodes are not in NUDOS.
-      query = "SELECT LINEAS.IDNUDO1, LINEAS.IDNUDO2, 'L' AS TIPO, PNUDO1 AS P12, QNUDO1 AS Q12, PNUDO1+PNUDO2 AS PLOSS, QNUDO1 +QNUDO2 AS QLOSS FROM (LINEAS INNER JOIN NUDOS ON LINEAS.IDNUDO1 = NUDOS.IDNUDO) INNER JOIN NUDOS AS NUDOS_1 ON LINEAS.IDNUDO2 = NUDOS_1.IDNUDO UNION SELECT IDNUDO1, IDNUDO2, 'T' AS TIPO,PNUDO1 AS P12, QNUDO1 AS Q12, PNUDO1+PNUDO2 AS PLOSS, QNUDO1 +QNUDO2 AS QLOSS FROM (TRANSFORMADORES INNER JOIN NUDOS ON TRANSFORMADORES.IDNUDO1 = NUDOS.IDNUDO) INNER JOIN NUDOS AS NUDOS_1 ON TRANSFORMADORES.IDNUDO2 = NUDOS_1.IDNUDO "
+      ' 0.2. The inner joins leave out branches whose end nodes are not in NUDOS. UNION ALL keeps
+      ' two equal parallel branches as two rows.
+      query = "SELECT LINEAS.IDNUDO1, LINEAS.IDNUDO2, 'L' AS TIPO, PNUDO1 AS P12, QNUDO1 AS Q12, PNUDO1+PNUDO2 AS PLOSS, QNUDO1 +QNUDO2 AS QLOSS FROM (LINEAS INNER JOIN NUDOS ON LINEAS.IDNUDO1 = NUDOS.IDNUDO) INNER JOIN NUDOS AS NUDOS_1 ON LINEAS.IDNUDO2 = NUDOS_1.IDNUDO UNION ALL SELECT IDNUDO1, IDNUDO2, 'T' AS TIPO,PNUDO1 AS P12, QNUDO1 AS Q12, PNUDO1+PNUDO2 AS PLOSS, QNUDO1 +QNUDO2 AS QLOSS FROM (TRANSFORMADORES INNER JOIN NUDOS ON TRANSFORMADORES.IDNUDO1 = NUDOS.IDNUDO) INNER JOIN NUDOS AS NUDOS_1 ON TRANSFORMADORES.IDNUDO2 = NUDOS_1.IDNUDO "
       dse.Clear()
       odda = New OleDbDataAdapter(query, cadenaDeConexion)
       odda.Fill(dse, "RAMAS")
+      DataGridView1.RowCount += dse.Tables("RAMAS").Rows.Count
       'titulos
       For j = 0 To dse.Tables("RAMAS").Columns.Count - 1
         DataGridView1.Rows(i).Cells(j).Value = dse.Tables("RAMAS").Columns(j).ColumnName

@@ -17,8 +17,9 @@ Namespace Global.System.Data.OleDb
             sql = Regex.Replace(sql, "\bfalse\b", "0", Opciones)
             sql = Contadores(sql)
             sql = UpdateConJoin(sql)
-            ' A constant in Jet's GROUP BY groups nothing; SQLite would read it as a column number.
-            Return Regex.Replace(sql, "\bGROUP\s+BY\s+(.+?)(?=\s+ORDER\s+BY\b|\s+HAVING\b|\s+UNION\b|;|$)",
+            ' A constant in Jet's GROUP BY groups nothing; SQLite would read it as a column number. A
+            ' GROUP BY inside a subquery ends at its closing parenthesis.
+            Return Regex.Replace(sql, "\bGROUP\s+BY\s+(.+?)(?=\s+ORDER\s+BY\b|\s+HAVING\b|\s+UNION\b|\s*\)|;|$)",
                 Function(m) "GROUP BY " & String.Join(", ", m.Groups(1).Value.Split(","c).Where(Function(t) Not IsNumeric(t.Trim()))), Opciones)
         End Function
 
