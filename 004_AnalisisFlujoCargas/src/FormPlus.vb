@@ -34,6 +34,7 @@ Public Class FormPlus : Inherits Form
             Dim enlace As Binding = control.DataBindings("Text")
             If enlace IsNot Nothing Then
                 AddHandler control.TextChanged, AddressOf escribirTexto
+                AddHandler enlace.Parse, AddressOf vacioComoNulo
                 Dim fuente As BindingSource = TryCast(enlace.DataSource, BindingSource)
                 If fuente IsNot Nothing AndAlso Not fuentes.Contains(fuente) Then
                     fuentes.Add(fuente)
@@ -54,11 +55,19 @@ Public Class FormPlus : Inherits Form
         If IsDBNull(e.Value) Then e.Value = False
     End Sub
 
+    ''' <summary>
+    ''' An emptied number box writes Null, as .NET's formatted binding does; Mono cannot read ""
+    ''' as a number and would keep the focus in the box when it is left.
+    ''' </summary>
+    Private Sub vacioComoNulo(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+
     Private Sub escribirTexto(ByVal sender As Object, ByVal e As EventArgs)
         Try
             CType(sender, Control).DataBindings("Text").WriteValue()
         Catch
-            ' A box emptied or half typed keeps the last value it could write.
+            ' A box half typed keeps the last value it could write.
         End Try
     End Sub
 

@@ -216,9 +216,11 @@ Public Class MAIN
             End With
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Saving copies the current database file, replacing the target that the dialog
-                ' has asked to overwrite. Afterwards the copy becomes the active case, so later
-                ' edits go to it.
-                My.Computer.FileSystem.CopyFile(miRed.Archivo, SaveFileDialog1.FileName, True)
+                ' has asked to overwrite; the open file itself already holds the case and is left
+                ' as it is. Afterwards the copy becomes the active case, so later edits go to it.
+                If IO.Path.GetFullPath(SaveFileDialog1.FileName) <> IO.Path.GetFullPath(miRed.Archivo) Then
+                    My.Computer.FileSystem.CopyFile(miRed.Archivo, SaveFileDialog1.FileName, True)
+                End If
                 archivo = SaveFileDialog1.FileName
                 actualizar()
             End If
