@@ -53,6 +53,11 @@ Public Class VentanasTests
         Assert.Equal(3, Filas(New ListRamas).Length)
         Assert.Equal("T23", Filas(New ListTransformadores).Single().Cells("IDTRAFO").Value)
         Assert.Equal(2, Filas(New frmListadoDatosLineas).Length)
+        ' A second query shows its own columns only.
+        Dim shunts As New ListShunts
+        shunts.Show()
+        shunts.DataSource = "SELECT IDNUDO FROM NUDOS"
+        Assert.Equal(1, shunts.DataGridView1.ColumnCount)
     End Sub
 
     <Fact>

@@ -32,8 +32,8 @@ Public Class FrmListado
     End Property
 
     ''' <summary>
-    ''' Assigning a query runs it at once and binds the result. An empty string leaves the grid as
-    ''' it was.
+    ''' Assigning a query runs it at once and binds the result in a new table, so the columns are
+    ''' those of this query alone. An empty string leaves the grid as it was.
     ''' </summary>
     Public Property DataSource() As String
         Get
@@ -43,7 +43,7 @@ Public Class FrmListado
             sql = vstr_SQL
             Dim obj_column As DataGridViewColumn
             If sql <> "" Then
-                dt.Clear()
+                dt = New DataTable
                 comando = New OleDbDataAdapter(sql, cnn)
                 comando.Fill(dt)
                 Me.DataGridView1.DataSource = dt
