@@ -60,17 +60,10 @@ Public Class FrmCargas
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
         If Me.CARGASBindingSource.Position <> -1 Then ' 'Sólo borrar, si hay algo para borrar
-            Dim fila As DataRow = CType(Me.CARGASBindingSource.Current, DataRowView).Row
-            Me.CARGASBindingSource.RemoveCurrent()
-            ' The deletion is written to the database at once; Cancel cannot undo it. A deletion
-            ' the database refuses brings the row back.
-            Try
-                Me.CARGASTableAdapter.Update(RedelectricaDataSet.CARGAS)
+            ' The deletion is written to the database at once; Cancel cannot undo it.
+            If borrarActual(Me.CARGASBindingSource, Sub() Me.CARGASTableAdapter.Update(RedelectricaDataSet.CARGAS)) Then
                 DialogResult = DialogResult.OK
-            Catch ex As Exception
-                fila.RejectChanges()
-                MsgBox(ex.Message)
-            End Try
+            End If
         End If
     End Sub
 

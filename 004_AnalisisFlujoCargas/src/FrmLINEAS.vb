@@ -87,17 +87,10 @@ Public Class FrmLINEAS
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
-        ' The deletion is written to the database at once, with no confirmation. A deletion the
-        ' database refuses brings the row back.
-        Dim fila As DataRow = CType(LINEASBindingSource.Current, DataRowView).Row
-        LINEASBindingSource.RemoveCurrent()
-        Try
-            LINEASTableAdapter.Update(RedelectricaDataSet.LINEAS)
+        ' The deletion is written to the database at once, with no confirmation.
+        If borrarActual(LINEASBindingSource, Sub() LINEASTableAdapter.Update(RedelectricaDataSet.LINEAS)) Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
-        Catch ex As Exception
-            fila.RejectChanges()
-            MsgBox(ex.Message)
-        End Try
+        End If
     End Sub
 
     Private Sub IDNUDO1ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

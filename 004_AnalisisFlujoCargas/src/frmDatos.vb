@@ -21,4 +21,21 @@ Public Class frmDatos
         registroinicial = id
         Me.ShowDialog()
     End Sub
+
+    ''' <summary>
+    ''' Removes the current record and writes the deletion through guardar. A deletion the
+    ''' database refuses brings the record back and shows why; the answer tells whether it went.
+    ''' </summary>
+    Protected Function borrarActual(ByVal fuente As BindingSource, ByVal guardar As Action) As Boolean
+        Dim fila As DataRow = CType(fuente.Current, DataRowView).Row
+        fuente.RemoveCurrent()
+        Try
+            guardar()
+            Return True
+        Catch ex As Exception
+            fila.RejectChanges()
+            MsgBox(ex.Message)
+            Return False
+        End Try
+    End Function
 End Class

@@ -78,16 +78,9 @@ Public Class frmGENERADORES
 
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
-        ' A deletion the database refuses brings the row back.
-        Dim fila As DataRow = CType(Me.GENERADORESBindingSource.Current, DataRowView).Row
-        Me.GENERADORESBindingSource.RemoveCurrent()
-        Try
-            Me.GENERADORESTableAdapter.Update(Me.RedelectricaDataSet.GENERADORES)
+        If borrarActual(Me.GENERADORESBindingSource, Sub() Me.GENERADORESTableAdapter.Update(Me.RedelectricaDataSet.GENERADORES)) Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
-        Catch ex As Exception
-            fila.RejectChanges()
-            MsgBox(ex.Message)
-        End Try
+        End If
     End Sub
 
     Private Sub GENERADORESbindingsource_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles GENERADORESBindingSource.AddingNew

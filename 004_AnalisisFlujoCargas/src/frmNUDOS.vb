@@ -86,21 +86,16 @@ Public Class frmNUDOS
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
-        ' The name is read before RemoveCurrent drops the row; the tree entry goes once the
-        ' database has dropped it too. A deletion the database refuses brings the row back.
+        ' The name is read before the row goes; the tree entry goes once the database has
+        ' dropped it too.
         Dim id As String = Me.IDNUDOTextBox.Text
-        Dim fila As DataRow = CType(NUDOSBindingSource.Current, DataRowView).Row
-        NUDOSBindingSource.RemoveCurrent()
-        If Me.RedelectricaDataSet.HasChanges Then
-            Try
-                Me.NUDOSTableAdapter.Update(Me.RedelectricaDataSet.NUDOS)
-                MAIN.RedTreeView1.deleteNudo(id)
-                Me.DialogResult = Windows.Forms.DialogResult.OK
-            Catch ex As Exception
-                fila.RejectChanges()
-                MsgBox(ex.Message)
-            End Try
-        End If
+        borrarActual(NUDOSBindingSource, Sub()
+                                             If Me.RedelectricaDataSet.HasChanges Then
+                                                 Me.NUDOSTableAdapter.Update(Me.RedelectricaDataSet.NUDOS)
+                                                 MAIN.RedTreeView1.deleteNudo(id)
+                                                 Me.DialogResult = Windows.Forms.DialogResult.OK
+                                             End If
+                                         End Sub)
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged

@@ -65,17 +65,10 @@ Public Class frmSHUNTS
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBorrar.Click
-        Dim fila As DataRow = CType(SHUNTSBindingSource.Current, DataRowView).Row
-            SHUNTSBindingSource.RemoveCurrent()
-            ' The deletion reaches the database at once, with no confirmation step. A deletion the
-            ' database refuses brings the row back.
-        Try
-            SHUNTSTableAdapter.Update(Me.RedelectricaDataSet.SHUNTS)
+        ' The deletion reaches the database at once, with no confirmation step.
+        If borrarActual(SHUNTSBindingSource, Sub() SHUNTSTableAdapter.Update(Me.RedelectricaDataSet.SHUNTS)) Then
             Me.DialogResult = DialogResult.OK
-        Catch ex As Exception
-            fila.RejectChanges()
-            MsgBox(ex.Message)
-        End Try
+        End If
     End Sub
 
     Private Sub SHUNTSBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

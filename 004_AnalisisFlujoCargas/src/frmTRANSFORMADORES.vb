@@ -106,17 +106,11 @@ Public Class FrmTRANSFORMADORES
     End Sub
 
     Private Sub btnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrar.Click, BindingNavigatorDeleteItem.Click
-        Dim fila As DataRow = CType(Me.TRANSFORMADORESBindingSource.Current, DataRowView).Row
-        Me.TRANSFORMADORESBindingSource.RemoveCurrent()
         ' A delete is written to the database at once, whether it comes from this button or the
-        ' navigator. A deletion the database refuses brings the row back.
-        Try
-            Me.TRANSFORMADORESTableAdapter.Update(Me.RedelectricaDataSet.TRANSFORMADORES)
+        ' navigator.
+        If borrarActual(Me.TRANSFORMADORESBindingSource, Sub() Me.TRANSFORMADORESTableAdapter.Update(Me.RedelectricaDataSet.TRANSFORMADORES)) Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Catch ex As System.Exception
-            fila.RejectChanges()
-            MsgBox(ex.Message)
-        End Try
+        End If
     End Sub
 #End Region
 
