@@ -80,8 +80,8 @@ Public Class Sistema
     End Sub
 
     ''' <summary>
-    ''' Reads only the diagonal and upper part of A and overwrites b from the bottom up. Continuing
-    ''' the example: x1 = 1/1 = 1, x0 = (3 - 1)/2 = 1. A system of no equations is left as is.
+    ''' Reads only the diagonal and upper part of A and overwrites b from the bottom up. A system of
+    ''' no equations is left as is.
     ''' </summary>
     Public Sub SubstitucionRegresiva()
 
@@ -90,7 +90,6 @@ Public Class Sistema
         If necuaciones > 0 Then b(necuaciones - 1) = b(necuaciones - 1) / A(necuaciones - 1, necuaciones - 1)
 
         For i = necuaciones - 2 To 0 Step -1
-            Dim sumatorio As Double = 0
             For j = i + 1 To necuaciones - 1
                 b(i) = b(i) - A(i, j) * b(j)
             Next
@@ -103,9 +102,8 @@ Public Class Sistema
     ''' Assumes a unit diagonal, so it never divides. Row 0 of b is left as is.
     ''' </summary>
     Public Sub SubstitucionProgresiva()
-        Dim j As Integer, i As Integer, sumatorio As Integer
+        Dim j As Integer, i As Integer
         Dim nfil As Integer = necuaciones - 1
-        Dim ncolumn As Integer = necuaciones
         For j = 1 To nfil
             For i = 0 To j - 1
                 b(j) = b(j) - A(j, i) * b(i)

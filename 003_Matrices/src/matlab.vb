@@ -4,9 +4,9 @@ Module matlab
     ''' </summary>
     Function ResolverSistemaMlab(ByVal A As Double(,), ByVal b As Double()) As Double()
         Try
-            Dim c(b.GetUpperBound(0)) As Double
-            Dim cc(b.GetUpperBound(0)) As Double
-            Dim xx(b.GetUpperBound(0)) As Double
+            Dim bImag(b.GetUpperBound(0)) As Double
+            Dim xImag(b.GetUpperBound(0)) As Double
+            Dim x(b.GetUpperBound(0)) As Double
 
             Dim Aimag(A.GetUpperBound(0), A.GetUpperBound(1)) As Double
             Dim matlab_application As Object
@@ -15,13 +15,13 @@ Module matlab
             matlab_application.Execute("syms S;")
 
             matlab_application.PutFullMatrix("A", "base", A, Aimag)
-            matlab_application.PutFullMatrix("b", "base", b, c)
+            matlab_application.PutFullMatrix("b", "base", b, bImag)
 
             Call matlab_application.Execute("x = A\b")
-            matlab_application.GetFullMatrix("x", "base", xx, cc)
+            matlab_application.GetFullMatrix("x", "base", x, xImag)
 
             matlab_application = Nothing
-            Return xx
+            Return x
         Catch ex As Exception
             ' Every failure maps to this message, including MATLAB errors, and the original
             ' exception is dropped.
