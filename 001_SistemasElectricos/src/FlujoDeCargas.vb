@@ -175,7 +175,7 @@ Public Class FlujoDeCargas
     ''' </summary>
     Public Function addNudo(ByVal idnudo As String, ByVal tipo As Integer, ByVal V As Double, ByVal Vangle As Double, ByVal Vnom As Double) As Boolean
         Dim miNudo As New Nudo(idnudo)
-        If tipo = 3 Then
+        If tipo = TIPONUDO.OSCILANTE Then
             miNudo.tipoNudo = TIPONUDO.OSCILANTE
         Else
             miNudo.tipoNudo = TIPONUDO.PQ
@@ -196,8 +196,7 @@ Public Class FlujoDeCargas
         nnudos = nnudos + 1
     End Function
     Public Sub addGenerador(ByVal idnudo As String, ByVal Vprog As Double, ByVal P As Double, ByVal Q As Double, ByVal Pmax As Double, ByVal Pmin As Double, ByVal Qmax As Double, ByVal Qmin As Double)
-        Dim miNudo As New Nudo
-        miNudo = Me(idnudo)
+        Dim miNudo As Nudo = Me(idnudo)
         With miNudo
             ' Without a regulated voltage the generator counts as negative load: it changes no bus
             ' type and adds no limits.
@@ -235,8 +234,7 @@ Public Class FlujoDeCargas
         End With
     End Sub
     Public Sub addCarga(ByVal idnudo As String, ByVal P As Double, ByVal Q As Double)
-        Dim miNudo As New Nudo
-        miNudo = Me(idnudo)
+        Dim miNudo As Nudo = Me(idnudo)
         With miNudo
             'A veces los bancos capacitivos tienen signo positivo.
             .Pd = .Pd + P 'Signo negativo debido al 
@@ -244,10 +242,9 @@ Public Class FlujoDeCargas
         End With
     End Sub
     Public Sub addShunt(ByVal idnudo As String, ByVal G As Double, ByVal B As Double)
-        Dim miNudo As New Nudo
+        Dim miNudo As Nudo = Me(idnudo)
         Dim shuntNudo As Integer
         Dim miY As New Complejo
-        miNudo = Me(idnudo)
         shuntNudo = hsNudos(idnudo)
         miY.Real = G
         miY.Imaginario = B
@@ -392,9 +389,8 @@ Public Class FlujoDeCargas
 
     Private Sub calcularSlack()
         Dim i As Integer
-        Dim miNudo As New Nudo
+        Dim miNudo As Nudo
         For i = 0 To nnudos - 1
-            miNudo = New Nudo
             miNudo = nudos(i)
             If miNudo.tipoNudo = TIPONUDO.OSCILANTE Then   'Cálculo C.S.S. OSCILANTE
                 ' Slack generation is the computed injection plus its own demand.
@@ -618,7 +614,7 @@ Public Class FlujoDeCargas
     End Sub
 
     Private Sub actualizarAngulos(ByVal dx As IVector(Of Double))
-        Dim miNudo As New Nudo
+        Dim miNudo As Nudo
         Dim i As Integer
         Dim j As Integer = 0
         ' j advances only on buses that have a P row, keeping dx aligned with ResiduoP.
@@ -632,7 +628,7 @@ Public Class FlujoDeCargas
         Next i
     End Sub
     Private Sub actualizarTensiones(ByVal dx As IVector(Of Double))
-        Dim miNudo As New Nudo
+        Dim miNudo As Nudo
         Dim i As Integer
         Dim j As Integer = 0
         For i = 0 To nnudos - 1
@@ -714,10 +710,8 @@ Public Class FlujoDeCargas
     Private Function ReasignacionPV(ByRef bus As Nudo) As Boolean
         'Esta función revierte el cambio de tipoNudo de una iteración anterior
         'y cambia el estado del bus de PQ a PV
-        Dim estado As Double = bus.Qg
-
         ' Exact equality holds because comprobarReactiva assigned the limit value itself.
-        If estado = bus.Qmin Then
+        If bus.Qg = bus.Qmin Then
             ' Held at Qmin with U below its setpoint means more reactive power is possible, so
             ' regulation resumes. The Qmax branch is the mirror case.
             If bus.U.modulo < bus.Uprog Then
@@ -726,7 +720,7 @@ Public Class FlujoDeCargas
                 bus.U.modulo = bus.Uprog
                 Return True
             End If
-        ElseIf estado = bus.Qmax Then
+        ElseIf bus.Qg = bus.Qmax Then
             If bus.U.modulo > bus.Uprog Then
                 bus.tipoNudo = TIPONUDO.PV
                 nPV = nPV + 1

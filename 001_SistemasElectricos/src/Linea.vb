@@ -43,8 +43,8 @@ Public Class Linea
     ''' </summary>
     Public Overrides Function ToString() As String
         Dim s As String = ""
-        s += (id.ToString.PadRight(20))
-        s += (nudo1.id + "-" + nudo2.id + " ").ToString.PadLeft(12)
+        s += (id.PadRight(20))
+        s += (nudo1.id + "-" + nudo2.id + " ").PadLeft(12)
         s += Math.Round(z.Real, 5).ToString.PadLeft(7)
         s += Math.Round(z.Imaginario, 5).ToString.PadLeft(7)
         s += Math.Round(y.Real, 5).ToString.PadLeft(7)

@@ -192,7 +192,7 @@ Public Class Nudo
 
     Public Overrides Function ToString() As String
         Dim s As String = ""
-        s += Idnudo.ToString.PadRight(10) & vbTab
+        s += Idnudo.PadRight(10) & vbTab
         s += tipo & vbTab
         s += tension.modulo.ToString.PadLeft(8) & vbTab
         s += tension.argumento.ToString.PadLeft(8)
