@@ -13,7 +13,7 @@ Public Class FrmCargas
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmCargas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CARGASTableAdapter.Fill(Me.RedelectricaDataSet.CARGAS)
         ' The bus can only be edited on a new load.
         Me.IDNUDOTextBox.Enabled = False

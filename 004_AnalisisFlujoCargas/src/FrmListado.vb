@@ -91,7 +91,7 @@ Public Class FrmListado
         DataGridView1.Invalidate()
     End Sub
 
-    Private Sub frmListadoContinuo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmListado_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridView1.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomCenter
         DataGridView1.DefaultCellStyle.Format = formatoDecimal
     End Sub
@@ -104,12 +104,12 @@ Public Class FrmListado
         libroexcel = appexcel.Workbooks.Add()  'Crear nuevo libro
 
         'Adecuar la hoja creada
-        Dim sinDatos As Object
+        Dim hoja As Object
         Try
             Dim row As Integer = 1
             Dim column As Integer
             appexcel.Columns.numberFormat = formatoDecimal.Replace(".", ",")
-            sinDatos = libroexcel.Worksheets(1)
+            hoja = libroexcel.Worksheets(1)
             ' The title goes in row 1 and the headers in row 3. Data starts in row 4.
             appexcel.Cells(row, 1) = "INFORME DE FLUJO DE CARGAS : " & Me.Text.ToUpper
             row += 2
@@ -140,7 +140,7 @@ Public Class FrmListado
         End Try
     End Sub
 
-    Private Sub frmListadoContinuo_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub FrmListado_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         DataGridView1.Dock = DockStyle.Fill
         DataGridView1.Width = Me.Width
     End Sub

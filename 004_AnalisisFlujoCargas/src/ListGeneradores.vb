@@ -3,7 +3,7 @@ Public Class ListGeneradores
     ''' <summary>
     ''' Also runs on GotFocus, so the data and the red marks are rebuilt each time.
     ''' </summary>
-    Private Sub frmGeneradores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.GotFocus
+    Private Sub ListGeneradores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, Me.GotFocus
         Dim columnas As DataGridViewColumnCollection
         ' P and Q are negated and become zero when CONEXION is zero.
         DataSource = "SELECT IDGENERADOR, GENERADORES.IDNUDO,-generadores.vregul*generadores.vprog as vp, -Pg*GENERADORES.CONEXION AS P, -Qg*GENERADORES.CONEXION AS Q, NUDOS.TENSIONMODULO AS V, PMAX, PMIN, QMAX, QMIN, GENERADORES.CONEXION FROM NUDOS INNER JOIN GENERADORES ON NUDOS.IDNUDO = GENERADORES.IDNUDO;"
@@ -49,8 +49,7 @@ Public Class ListGeneradores
                 DataGridView1.RefreshEdit()
             End If
             ' When P is out of limits, the voltage cell is marked as well.
-            If CDbl(DataGridView1.Rows(f).Cells("P").Value) >= CDbl(DataGridView1.Rows(f).Cells("PMAX").Value) _
-                Or CDbl(DataGridView1.Rows(f).Cells("P").Value) <= CDbl(DataGridView1.Rows(f).Cells("PMIN").Value) Then
+            If P >= PMax Or P <= Pmin Then
                 DataGridView1.Rows(f).Cells("P").Style.ForeColor = Color.Red
                 DataGridView1.Rows(f).Cells("V").Style.ForeColor = Color.Red
                 DataGridView1.RefreshEdit()

@@ -10,20 +10,16 @@ Public Class ListJacobiana
   ''' entries stay blank.
   ''' </summary>
   Public Overrides Sub Refresh()
-    Dim n, datosvalidos As Integer
+    Dim n As Integer
     Dim i As Integer
     Dim j As Integer
     Dim k As Integer
-    Dim s As Object
-    Dim s1 As Object
-    Dim fila As DataRow
     Dim k1 As Integer
 
     Dim jac As Matrices.IMatriz(Of Double)
 
 
     Dim nudo As SistemasElectricos.Nudo
-    Dim matrizY As Matrices.IMatriz(Of Complejos.Complejo)
     Dim red As SistemasElectricos.SistemaElectrico
     miRed.CargarSistema(red)
     jac = red.getJacobiana

@@ -5,7 +5,7 @@ Imports System
 
 Public Class ListMatrizYbus
 
-  Private Sub frmMatrizYbus_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub ListMatrizYbus_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Refresh()
   End Sub
   ''' <summary>
@@ -16,7 +16,6 @@ Public Class ListMatrizYbus
     Dim i As Integer
     Dim j As Integer
     Dim n As Integer
-    Dim fila As DataRow
     Dim matrizY As Matrices.IMatriz(Of Complejos.Complejo)
     Dim red As SistemasElectricos.SistemaElectrico
     miRed.CargarSistema(red)

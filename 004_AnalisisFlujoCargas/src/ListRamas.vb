@@ -4,7 +4,7 @@ Imports System.Drawing
 
 Public Class ListRamas
 
-  Private Sub frmLineasLIst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub ListRamas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' S12 is the apparent power at the sending end, e.g. P = 30 and Q = 40 give 50 MVA. Output
     ' column names come from the first SELECT, so transformer ids sit under IDLINEA.
     Me.DataSource = "SELECT LINEAS.IDLINEA, 'L' AS TIPO, LINEAS.IDNUDO1, LINEAS.IDNUDO2, LINEAS.PNUDO1, LINEAS.QNUDO1,Sqr(lineas.pnudo1*lineas.pnudo1+lineas.qnudo1*lineas.qnudo1)as S12, SN, (pnudo1+pnudo2) AS Ploss,(lineas.qnudo1+lineas.qnudo2) AS Qloss, CONEXION FROM LINEAS UNION SELECT TRANSFORMADORES.IDTRAFO,'T' AS TIPO, TRANSFORMADORES.IDNUDO1, TRANSFORMADORES.IDNUDO2, TRANSFORMADORES.PNUDO1, TRANSFORMADORES.QNUDO1,sqr(transformadores.pnudo1*transformadores.pnudo1+transformadores.qnudo1*transformadores.qnudo1) as s12, SN, Abs(transformadores.pnudo1+transformadores.pnudo2) AS Ploss, (transformadores.qnudo1+transformadores.qnudo2) AS Qloss, CONEXION FROM TRANSFORMADORES order by idnudo1,idnudo2 ;"

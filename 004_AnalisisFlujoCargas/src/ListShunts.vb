@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class ListShunts
 
-  Private Sub frmshuntsList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub ListShunts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' -PS*CONEXION shows PS when CONEXION is -1 and 0 when it is 0. The same holds for QS.
     Me.DataSource = "select IDSHUNT ,shunts.IDNUDO as Nudo, -PS*shunts.CONEXION AS Ps,-QS*shunts.CONEXION AS Qs,shunts.CONEXION FROM shunts;"
     requery()

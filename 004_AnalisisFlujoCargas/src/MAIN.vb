@@ -15,7 +15,7 @@ Public Class MAIN
             actualizar()
         End Set
     End Property
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MAIN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Case-dependent menus stay off until New, Open or Import succeeds.
         disableMenus()
         ' Falls back to C:\ when the default folder cannot be created.
@@ -153,7 +153,6 @@ Public Class MAIN
         OpenFileDialog1.Title = "Importar caso de estudio"
         Try
 
-            Dim nombrearch As String = ""
             '' Si  no se selecciona archivo, se sale 
             If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
             Else
@@ -373,14 +372,12 @@ Public Class MAIN
     End Sub
 
     Private Sub ValidarRedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValidarRedToolStripMenuItem.Click
-        Dim buen As Boolean = True
         Dim sis As SistemaElectrico
         miRed.CargarSistema(sis)
         ' Islands are checked first. validar runs only on a connected network, and the success
         ' message follows only when it finds no line between different voltages.
         If sis.tieneIslas Then
             MsgBox("El sistema está dividido en varias islas o hay nudos aislados")
-            buen = False
         ElseIf sis.validar() Then
             MsgBox("La topología de la red es correcta")
         End If

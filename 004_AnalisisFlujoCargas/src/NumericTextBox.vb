@@ -22,8 +22,6 @@ Partial Public Class NumericTextBox
     End Property
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim x As String
-        x = Format(formato, Text)
         ' Shows the value rounded to Decimales places; with 2, a value of 3.14159 becomes 3.14.
         Text = Math.Round(CDbl(Text), misdecimales)
     End Sub

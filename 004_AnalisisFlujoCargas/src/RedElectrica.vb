@@ -146,17 +146,17 @@ Public Class RedElectrica
     ''' </summary>
     Public Sub addCoordenada(ByVal id As String, ByVal ptox As Integer, ByVal ptoy As Integer, ByVal tipo As Single, Optional ByVal orientacion As Short = 0)
         Select Case tipo
-            Case 1 'Tipo de elemento Nudo
+            Case tipoEquipo.NUDO
                 NudoscoordenadasTableAdapter.Insert(id, ptox, ptoy, orientacion)
-            Case 2 'Tipo de elemento Generador
+            Case tipoEquipo.GENERADOR
                 GeneradorescoordenadasTableAdapter.Insert(id, ptox, ptoy, orientacion)
-            Case 3 'Tipo de elemento carga
+            Case tipoEquipo.CARGA
                 CargascoordenadasTableAdapter.Insert(id, ptox, ptoy, orientacion)
-            Case 4 'Tipo de elemento Shunt
+            Case tipoEquipo.SHUNT
                 ShuntscoordenadasTableAdapter.Insert(id, ptox, ptoy, orientacion)
-            Case 5 'Tipo de elemento Linea
+            Case tipoEquipo.LINEA
                 LineascoordenadasTableAdapter.Insert(id, ptox, ptoy)
-            Case 6 'Tipo de elemento Transformador
+            Case tipoEquipo.TRAFO
                 TransformadorescoordenadasTableAdapter.Insert(id, ptox, ptoy)
         End Select
     End Sub
@@ -298,7 +298,6 @@ Public Class RedElectrica
         Dim miFilaGenerador As redelectricaDataSet.GENERADORESRow
         Dim miGenerador As Generador
         Dim miFilaShunt As redelectricaDataSet.SHUNTSRow
-        Dim miFilaNudo1 As redelectricaDataSet.NUDOSRow
         Dim miFilaLinea As redelectricaDataSet.LINEASRow
         Dim miLinea As Linea
         Dim miFilaTrafo As redelectricaDataSet.TRANSFORMADORESRow
@@ -338,7 +337,6 @@ Public Class RedElectrica
         For Each miFilaShunt In dsRedElectrica.SHUNTS
             With miFilaShunt
                 If .CONEXION Then
-                    miFilaNudo1 = dsRedElectrica.NUDOS.FindByIDNUDO(.IDNUDO)
                     .Qs = miSistema.shunt(.IDSHUNT).Q * Sbase
                     .Ps = miSistema.shunt(.IDSHUNT).P * Sbase
                 End If
@@ -652,7 +650,7 @@ Public Class RedElectrica
         Dim numNudo As Integer = 1
         Dim hashNudos As Hashtable = New Hashtable
         Dim renglon As String
-        Dim yShunt As Double
+        Dim gShunt As Double
         Dim miArchivo As New StreamReader(strArchivo)
         'Convertir el archivo IEEE a base de datos;
         'el sistema se va a referenciar mediante los ids
@@ -690,7 +688,7 @@ Public Class RedElectrica
                 'Utilizando miNudo obtengo los parametros que quiero para insertarlos
                 ' en la base de datos
                 renglon = renglon.Replace(".", ",")
-                Dim P As Double
+                Dim bShunt As Double
 
                 Dim miNudo As New Nudo
 
@@ -714,8 +712,8 @@ Public Class RedElectrica
                 miNudo.Qd = renglon.Substring(49, 9)
                 ' The field at offset 106 is passed as the shunt's G and the one at 114 as its B.
                 ' A shunt row is created only when either one is nonzero.
-                yShunt = renglon.Substring(106, 7)
-                P = renglon.Substring(114, 7)
+                gShunt = renglon.Substring(106, 7)
+                bShunt = renglon.Substring(114, 7)
 
                 addNudo(miNudo.id, miNudo.tipoNudo, miNudo.U.modulo, miNudo.U.argumento, miNudo.Un)
 
@@ -733,8 +731,8 @@ Public Class RedElectrica
                     addcarga("C" & z, miNudo.id, miNudo.Pd, miNudo.Qd)
                     z = z + 1
                 End If
-                If yShunt <> 0 Or P <> 0 Then
-                    addshunt("S" & k, miNudo.id, yShunt, P)
+                If gShunt <> 0 Or bShunt <> 0 Then
+                    addshunt("S" & k, miNudo.id, gShunt, bShunt)
                     k = k + 1
                 End If
 
@@ -753,7 +751,7 @@ Public Class RedElectrica
                 renglon = renglon.Replace(".", ",")
 
 
-                Dim t As Integer, idnudo1, idnudo2 As String, r, tang, xLinea, bLinea, xRama As Double
+                Dim t As Integer, idnudo1, idnudo2 As String, r, tang, tTrafo, bLinea, xRama As Double
 
                 t = renglon.Substring(18, 1)
                 ' The numbers go through CInt because the keys were stored as Integer. A padded
@@ -766,15 +764,15 @@ Public Class RedElectrica
                 ' This field is the tap ratio. A ratio of exactly 0 or 1 makes the branch a line,
                 ' so a transformer at nominal ratio is stored as a line. Any other value, such as
                 ' 0.978, makes it a transformer with that tap.
-                xLinea = renglon.Substring(76, 5)
+                tTrafo = renglon.Substring(76, 5)
                 tang = renglon.Substring(83, 6)
 
-                If xLinea = 1 Or xLinea = 0 Then
+                If tTrafo = 1 Or tTrafo = 0 Then
                     ' Lines take G as 0 and the file's B as their charging susceptance.
                     addLinea("L" & x, idnudo1, idnudo2, r, xRama, 0, bLinea)
                     x = x + 1
                 Else
-                    addtrafo("T" & c, idnudo1, idnudo2, r, xRama, xLinea, tang)
+                    addtrafo("T" & c, idnudo1, idnudo2, r, xRama, tTrafo, tang)
                     c = c + 1
                 End If
 
@@ -873,13 +871,13 @@ Public Class RedElectrica
                     ' Numeric types are replaced by the text the import expects. Codes 0 and 1
                     ' both become PQ.
                     Select Case midatarow("TIPONUDO")
-                        Case 0
+                        Case TIPONUDO.PQ
                             .Cells(fila, 4).VALUE = "PQ"
-                        Case 1
+                        Case TIPONUDO.PQCONVERSO
                             .Cells(fila, 4).VALUE = "PQ"
-                        Case 2
+                        Case TIPONUDO.PV
                             .Cells(fila, 4).VALUE = "PV"
-                        Case 3
+                        Case TIPONUDO.OSCILANTE
                             .Cells(fila, 4).VALUE = "OSC"
                     End Select
                 End With
@@ -952,7 +950,7 @@ Public Class RedElectrica
     End Sub
 
     Public Sub ExportToText(ByVal strArchivo As String)
-        Dim miStremWriter As New StreamWriter(strArchivo)
+        Dim miStreamWriter As New StreamWriter(strArchivo)
         Dim miadaptador As Data.OleDb.OleDbDataAdapter
         Dim miconexion As Data.OleDb.OleDbConnection
         Dim midataset As Data.DataSet
@@ -1091,14 +1089,14 @@ Public Class RedElectrica
             ' The reverse of the import's point-to-comma swap. It also turns any comma inside a
             ' bus name into a point.
             cadena = cadena.Replace(",", ".")
-            miStremWriter.WriteLine(cadena)
+            miStreamWriter.WriteLine(cadena)
 
 
         Catch ex As Exception
             Throw New Exception("Error al exportar a archivo IEEE - " & ex.Message)
         Finally
             'Cerrar conexiones
-            miStremWriter.Close()
+            miStreamWriter.Close()
             miconexion.Close()
             midataset.Clear()
             miadaptador = Nothing

@@ -59,7 +59,7 @@ Public Class RedTreeView
         Nodes("Transformadores").Nodes.Add(idtrafo, idtrafo & "(" & idnudo1 & "," & idnudo2 & ")")
     End Sub
 #End Region
-#Region "Metodos cears"
+#Region "Metodos clear"
     Sub clearNudos()
         Nodes("Nudos").Nodes.Clear()
     End Sub
@@ -75,7 +75,6 @@ Public Class RedTreeView
                 ' For "G1(N3)": i = 2, iparentesis = 5, so Substring(3, 2) = "N3".
                 i = nodohijo.Text.IndexOf("(")
                 iparentesis = nodohijo.Text.IndexOf(")")
-                Dim idnudo1 As String = nodohijo.Text.Substring(i + 1, iparentesis - i - 1)
                 If nodohijo.Text.Substring(i + 1, iparentesis - i - 1) = idnudo Then
                     Nodes("generadores").Nodes.Remove(nodohijo)
                 End If

@@ -23,7 +23,7 @@ Public Class frmGENERADORES
         Me.IDGENERADORTextBox.Focus()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
+    Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
 
         Me.GENERADORESBindingSource.CancelEdit()
         Me.DialogResult = Windows.Forms.DialogResult.Cancel

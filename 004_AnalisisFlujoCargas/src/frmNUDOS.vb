@@ -7,7 +7,7 @@ Public Class frmNUDOS
         Me.NUDOSTableAdapter.Connection.ConnectionString = cadenaDeConexion
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNUDOS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.NUDOSTableAdapter.Fill(Me.RedelectricaDataSet.NUDOS)
         Me.ActiveControl = Me.IDNUDOTextBox
         Me.NUDOSBindingSource.Position = NUDOSBindingSource.Find("IDNUDO", registroinicial)
@@ -108,20 +108,20 @@ Public Class frmNUDOS
             ' The slack bus is the one with TIPONUDO 3, and only one may exist. The type box edits
             ' whichever row is current, so the position moves to the old slack, sets it to 0, and
             ' then returns.
-            pos1 = NUDOSBindingSource.Find("TIPONUDO", 3)
+            pos1 = NUDOSBindingSource.Find("TIPONUDO", TIPONUDO.OSCILANTE)
             If pos1 <> -1 Then
                 'SI LO HAY LO CONVIERTO EN NO SLACK
                 NUDOSBindingSource.Position = pos1
-                TIPONUDOTextBox.Text = 0
+                TIPONUDOTextBox.Text = TIPONUDO.PQ
                 NUDOSBindingSource.Position = pos
             End If
             CheckBox1.CheckState = CheckState.Checked
-            TIPONUDOTextBox.Text = 3
+            TIPONUDOTextBox.Text = TIPONUDO.OSCILANTE
 
         End If
     End Sub
 
-    Private Sub NUDosbindingsource1_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDOSBindingSource.CurrentChanged
+    Private Sub NUDOSBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDOSBindingSource.CurrentChanged
         ' Mono raises this before its bindings show the new record; .NET after.
         TIPONUDOTextBox.DataBindings("Text").ReadValue()
 
@@ -136,8 +136,8 @@ Public Class frmNUDOS
             actualizarTension()
             ' The Try covers empty or non-numeric text in the kV and type conversions on a new
             ' row.
-            Dim temp As TIPONUDO = TIPONUDOTextBox.Text
-            txtTipo.Text = temp.ToString
+            Dim tipo As TIPONUDO = TIPONUDOTextBox.Text
+            txtTipo.Text = tipo.ToString
         Catch : End Try
 
     End Sub

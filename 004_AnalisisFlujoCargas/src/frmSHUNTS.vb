@@ -14,12 +14,11 @@ Public Class frmSHUNTS
         Me.SHUNTSTableAdapter.Fill(Me.RedelectricaDataSet.SHUNTS)
         IDNUDOTextBox.Enabled = False
         Me.ActiveControl = Me.IDSHUNTTextBox
-        IDNUDOTextBox.Enabled = False
         SHUNTSBindingSource.Position = SHUNTSBindingSource.Find("IDSHUNT", registroinicial)
         IDSHUNTTextBox.Focus()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
+    Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         SHUNTSBindingSource.CancelEdit()
         Me.DialogResult = DialogResult.Cancel
     End Sub

@@ -18,16 +18,12 @@ Public Class FrmTRANSFORMADORES
 
 #Region "Métodos Generados por el programador"
     Private Sub TRANSFORMADORES_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim codigo As String
-
         Me.TRANSFORMADORESTableAdapter.Fill(Me.RedelectricaDataSet.TRANSFORMADORES)
         Me.IDNUDO1TextBox.Enabled = False
         Me.IDNUDO2TextBox.Enabled = False
         ActiveControl = IDTRAFOTextBox
 
-        codigo = registroinicial
-
-        Me.TRANSFORMADORESBindingSource.Position = Me.TRANSFORMADORESBindingSource.Find("IDTRAFO", codigo)
+        Me.TRANSFORMADORESBindingSource.Position = Me.TRANSFORMADORESBindingSource.Find("IDTRAFO", registroinicial)
         Me.IDTRAFOTextBox.Focus()
 
     End Sub

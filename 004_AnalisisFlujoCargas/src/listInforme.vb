@@ -20,12 +20,10 @@ Public Class listInforme
   Public Sub requery()
     Dim query As String = "SELECT * FROM NUDOS"
     Dim dse As New DataSet
-    Dim connection As New OleDbConnection(miRed.redElectricaConectionString)
     ' This adapter builds its own connection from cadenaDeConexion, and Fill opens and closes it
     ' itself.
     Dim odda As New OleDbDataAdapter(query, cadenaDeConexion)
     Dim validos As New Hashtable
-    Dim numnudos As Integer
     DataGridView1.ColumnCount = 11
     DataGridView1.RowCount = 40
     Me.Width = 1188
@@ -33,7 +31,6 @@ Public Class listInforme
 
       Dim i As Integer = 0
       Dim fila As DataRow
-      Dim cuenta As Integer
       Dim j As Integer
       query = "select * from parametrosfc"
       odda.SelectCommand.CommandText = query
@@ -50,7 +47,7 @@ Public Class listInforme
       i += 1
       DataGridView1.Rows(i).Cells(0).Value = "S Base"
       DataGridView1.Rows(i).Cells(1).Value = dse.Tables(0).Rows(0).Item("sbase")
-      '----------------------toelrancia----------------------
+      '----------------------tolerancia----------------------
       i += 1
       DataGridView1.Rows(i).Cells(0).Value = "Tolerancia"
       DataGridView1.Rows(i).Cells(1).Value = dse.Tables(0).Rows(0).Item("tolerancia")
@@ -84,13 +81,13 @@ Public Class listInforme
         ' Type codes 0 to 3 are replaced by their names. Any other value stays as the raw number
         ' copied above.
         Select Case tn
-          Case 0
+          Case TIPONUDO.PQ
             DataGridView1.Rows(i).Cells(1).Value = "PQ"
-          Case 1
+          Case TIPONUDO.PQCONVERSO
             DataGridView1.Rows(i).Cells(1).Value = "PVCONVERSO"
-          Case 2
+          Case TIPONUDO.PV
             DataGridView1.Rows(i).Cells(1).Value = "PV"
-          Case 3
+          Case TIPONUDO.OSCILANTE
             DataGridView1.Rows(i).Cells(1).Value = "OSC"
         End Select
         i += 1
@@ -120,11 +117,9 @@ Public Class listInforme
 
       Me.DataGridView1.DefaultCellStyle.Format = formatoDecimal
     Catch ex As Exception
-      connection.Close()
       MsgBox(ex.Message)
     Finally
       dse.Clear()
-      connection.Close()
       odda = Nothing
     End Try
   End Sub
